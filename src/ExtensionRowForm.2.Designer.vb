@@ -1,0 +1,49 @@
+Partial Class ExtensionRowForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ProgressGraph As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnClose As System.Windows.Forms.Button
+    Friend WithEvents LblTimeUsed As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents InstitueLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnNext As System.Windows.Forms.Button
+    Friend WithEvents BtnCancel As System.Windows.Forms.Button
+    Friend WithEvents WelneZoLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents RTBoxExerciseText As AxRichTextLib.AxRichTextBox
+    Friend WithEvents BtnTemp As System.Windows.Forms.Button
+    Friend WithEvents BtnRightAlt As System.Windows.Forms.Button
+    Friend WithEvents BtnEnter As System.Windows.Forms.Button
+    Friend WithEvents BtnRightCtrl As System.Windows.Forms.Button
+    Friend WithEvents BtnContextMenu As System.Windows.Forms.Button
+    Friend WithEvents BtnRightWindow As System.Windows.Forms.Button
+    Friend WithEvents BtnSpace As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftAlt As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftWindow As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftCtrl As System.Windows.Forms.Button
+    Friend WithEvents BtnRightShift As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftShift As System.Windows.Forms.Button
+    Friend WithEvents BtnPipe As System.Windows.Forms.Button
+    Friend WithEvents BtnBS As System.Windows.Forms.Button
+    Friend WithEvents BtnPlus As System.Windows.Forms.Button
+    Friend WithEvents BtnMinus As System.Windows.Forms.Button
+    Friend WithEvents BtnRightBress As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftBress As System.Windows.Forms.Button
+    Friend WithEvents BtnQuot As System.Windows.Forms.Button
+    Friend WithEvents BtnCaps As System.Windows.Forms.Button
+    Friend WithEvents BtnTab As System.Windows.Forms.Button
+    Friend WithEvents BtnTiled As System.Windows.Forms.Button
+    Friend WithEvents BtnQueMark As System.Windows.Forms.Button
+    Friend WithEvents BtnGreaterThan As System.Windows.Forms.Button
+    Friend WithEvents BtnLessThan As System.Windows.Forms.Button
+    Friend WithEvents BtnM As System.Windows.Forms.Button
+    Friend WithEvents BtnN As System.Windows.Forms.Button
+    Friend WithEvents BtnB As System.Windows.Forms.Button
+    Friend WithEvents BtnV As System.Windows.Forms.Button
+    Friend WithEvents BtnC As System.Windows.Forms.Button
+    Friend WithEvents BtnX As System.Windows.Forms.Button
+    Friend WithEvents BtnZ As System.Windows.Forms.Button
+    Friend WithEvents BtnColon As System.Windows.Forms.Button
+    Friend WithEvents BtnL As System.Windows.Forms.Button
+    Friend WithEvents BtnK As System.Windows.Forms.Button
+    Friend WithEvents BtnJ As System.Windows.Forms.Button
+End Class

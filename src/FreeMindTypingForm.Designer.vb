@@ -1,0 +1,1061 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FreeMindTypingForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FreeMindTypingForm))
+        Me.BtnTemp = New System.Windows.Forms.Button
+        Me.BtnClose = New System.Windows.Forms.Button
+        Me.BtnSave = New System.Windows.Forms.Button
+        Me.BtnSaveAs = New System.Windows.Forms.Button
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.LblTimeUsed = New System.Windows.Forms.Label
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.InstitueLogo = New System.Windows.Forms.PictureBox
+        Me.BtnNext = New System.Windows.Forms.Button
+        Me.BtnCancel = New System.Windows.Forms.Button
+        Me.WelneZoLogo = New System.Windows.Forms.PictureBox
+        Me.RTBoxExerciseType = New AxRichTextLib.AxRichTextBox
+        Me.BtnRightAlt = New System.Windows.Forms.Button
+        Me.BtnEnter = New System.Windows.Forms.Button
+        Me.BtnRightCtrl = New System.Windows.Forms.Button
+        Me.BtnContextMenu = New System.Windows.Forms.Button
+        Me.BtnRightWindow = New System.Windows.Forms.Button
+        Me.BtnSpace = New System.Windows.Forms.Button
+        Me.BtnLeftAlt = New System.Windows.Forms.Button
+        Me.BtnLeftWindow = New System.Windows.Forms.Button
+        Me.BtnLeftCtrl = New System.Windows.Forms.Button
+        Me.BtnRightShift = New System.Windows.Forms.Button
+        Me.BtnLeftShift = New System.Windows.Forms.Button
+        Me.BtnPipe = New System.Windows.Forms.Button
+        Me.BtnBS = New System.Windows.Forms.Button
+        Me.BtnPlus = New System.Windows.Forms.Button
+        Me.BtnMinus = New System.Windows.Forms.Button
+        Me.BtnRightBress = New System.Windows.Forms.Button
+        Me.BtnLeftBress = New System.Windows.Forms.Button
+        Me.BtnQuot = New System.Windows.Forms.Button
+        Me.BtnCaps = New System.Windows.Forms.Button
+        Me.BtnTab = New System.Windows.Forms.Button
+        Me.BtnTiled = New System.Windows.Forms.Button
+        Me.BtnQueMark = New System.Windows.Forms.Button
+        Me.BtnGreaterThan = New System.Windows.Forms.Button
+        Me.BtnLessThan = New System.Windows.Forms.Button
+        Me.BtnM = New System.Windows.Forms.Button
+        Me.BtnN = New System.Windows.Forms.Button
+        Me.BtnB = New System.Windows.Forms.Button
+        Me.BtnV = New System.Windows.Forms.Button
+        Me.BtnC = New System.Windows.Forms.Button
+        Me.BtnX = New System.Windows.Forms.Button
+        Me.BtnZ = New System.Windows.Forms.Button
+        Me.BtnColon = New System.Windows.Forms.Button
+        Me.BtnL = New System.Windows.Forms.Button
+        Me.BtnK = New System.Windows.Forms.Button
+        Me.BtnJ = New System.Windows.Forms.Button
+        Me.BtnH = New System.Windows.Forms.Button
+        Me.BtnG = New System.Windows.Forms.Button
+        Me.BtnF = New System.Windows.Forms.Button
+        Me.BtnD = New System.Windows.Forms.Button
+        Me.BtnS = New System.Windows.Forms.Button
+        Me.BtnA = New System.Windows.Forms.Button
+        Me.BtnP = New System.Windows.Forms.Button
+        Me.BtnO = New System.Windows.Forms.Button
+        Me.BtnI = New System.Windows.Forms.Button
+        Me.BtnU = New System.Windows.Forms.Button
+        Me.BtnY = New System.Windows.Forms.Button
+        Me.BtnT = New System.Windows.Forms.Button
+        Me.BtnR = New System.Windows.Forms.Button
+        Me.BtnE = New System.Windows.Forms.Button
+        Me.BtnW = New System.Windows.Forms.Button
+        Me.BtnQ = New System.Windows.Forms.Button
+        Me.Btn0 = New System.Windows.Forms.Button
+        Me.Btn9 = New System.Windows.Forms.Button
+        Me.Btn8 = New System.Windows.Forms.Button
+        Me.Btn7 = New System.Windows.Forms.Button
+        Me.Btn6 = New System.Windows.Forms.Button
+        Me.Btn5 = New System.Windows.Forms.Button
+        Me.Btn4 = New System.Windows.Forms.Button
+        Me.Btn3 = New System.Windows.Forms.Button
+        Me.Btn2 = New System.Windows.Forms.Button
+        Me.Btn1 = New System.Windows.Forms.Button
+        CType(Me.InstitueLogo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.WelneZoLogo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RTBoxExerciseType, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'BtnTemp
+        '
+        Me.BtnTemp.BackgroundImage = CType(resources.GetObject("BtnTemp.BackgroundImage"), System.Drawing.Image)
+        Me.BtnTemp.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnTemp.Enabled = False
+        Me.BtnTemp.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnTemp.Location = New System.Drawing.Point(881, 478)
+        Me.BtnTemp.Name = "BtnTemp"
+        Me.BtnTemp.Size = New System.Drawing.Size(51, 40)
+        Me.BtnTemp.TabIndex = 195
+        Me.BtnTemp.UseVisualStyleBackColor = True
+        Me.BtnTemp.Visible = False
+        '
+        'BtnClose
+        '
+        Me.BtnClose.BackgroundImage = My.Resources.Close
+        Me.BtnClose.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnClose.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnClose.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.BtnClose.FlatAppearance.BorderSize = 0
+        Me.BtnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnClose.Location = New System.Drawing.Point(1162, 13)
+        Me.BtnClose.Name = "BtnClose"
+        Me.BtnClose.Size = New System.Drawing.Size(21, 21)
+        Me.BtnClose.TabIndex = 3
+        Me.BtnClose.UseVisualStyleBackColor = True
+        Me.BtnClose.Visible = False
+        '
+        'BtnSave
+        '
+        Me.BtnSave.BackColor = System.Drawing.Color.White
+        Me.BtnSave.BackgroundImage = My.Resources.saveBtn
+        Me.BtnSave.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnSave.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnSave.FlatAppearance.BorderSize = 0
+        Me.BtnSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnSave.Location = New System.Drawing.Point(847, 440)
+        Me.BtnSave.Name = "BtnSave"
+        Me.BtnSave.Size = New System.Drawing.Size(33, 29)
+        Me.BtnSave.TabIndex = 1
+        Me.BtnSave.Tag = ""
+        Me.ToolTip1.SetToolTip(Me.BtnSave, "Save")
+        Me.BtnSave.UseVisualStyleBackColor = False
+        '
+        'BtnSaveAs
+        '
+        Me.BtnSaveAs.BackColor = System.Drawing.Color.White
+        Me.BtnSaveAs.BackgroundImage = My.Resources.SaveAsBtn
+        Me.BtnSaveAs.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnSaveAs.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnSaveAs.FlatAppearance.BorderSize = 0
+        Me.BtnSaveAs.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnSaveAs.Location = New System.Drawing.Point(883, 439)
+        Me.BtnSaveAs.Name = "BtnSaveAs"
+        Me.BtnSaveAs.Size = New System.Drawing.Size(33, 29)
+        Me.BtnSaveAs.TabIndex = 2
+        Me.BtnSaveAs.Tag = "Save As"
+        Me.ToolTip1.SetToolTip(Me.BtnSaveAs, "Save As")
+        Me.BtnSaveAs.UseVisualStyleBackColor = False
+        '
+        'LblTimeUsed
+        '
+        Me.LblTimeUsed.AutoSize = True
+        Me.LblTimeUsed.BackColor = System.Drawing.Color.Transparent
+        Me.LblTimeUsed.Font = New System.Drawing.Font("Times New Roman", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblTimeUsed.ForeColor = System.Drawing.Color.Navy
+        Me.LblTimeUsed.Location = New System.Drawing.Point(1030, 164)
+        Me.LblTimeUsed.Name = "LblTimeUsed"
+        Me.LblTimeUsed.Size = New System.Drawing.Size(84, 23)
+        Me.LblTimeUsed.TabIndex = 257
+        Me.LblTimeUsed.Text = "00:00:00"
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1000
+        '
+        'InstitueLogo
+        '
+        Me.InstitueLogo.Image = My.Resources.InstituteLogo
+        Me.InstitueLogo.Location = New System.Drawing.Point(1022, 40)
+        Me.InstitueLogo.Name = "InstitueLogo"
+        Me.InstitueLogo.Size = New System.Drawing.Size(171, 61)
+        Me.InstitueLogo.TabIndex = 272
+        Me.InstitueLogo.TabStop = False
+        Me.InstitueLogo.Visible = False
+        '
+        'BtnNext
+        '
+        Me.BtnNext.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnNext.Location = New System.Drawing.Point(990, 565)
+        Me.BtnNext.Name = "BtnNext"
+        Me.BtnNext.Size = New System.Drawing.Size(224, 42)
+        Me.BtnNext.TabIndex = 1
+        Me.BtnNext.Text = "Next"
+        Me.BtnNext.UseVisualStyleBackColor = True
+        '
+        'BtnCancel
+        '
+        Me.BtnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.BtnCancel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnCancel.Location = New System.Drawing.Point(990, 613)
+        Me.BtnCancel.Name = "BtnCancel"
+        Me.BtnCancel.Size = New System.Drawing.Size(224, 38)
+        Me.BtnCancel.TabIndex = 2
+        Me.BtnCancel.Text = "Cancel"
+        Me.BtnCancel.UseVisualStyleBackColor = True
+        '
+        'WelneZoLogo
+        '
+        Me.WelneZoLogo.Image = My.Resources.WelneZo
+        Me.WelneZoLogo.Location = New System.Drawing.Point(1022, 431)
+        Me.WelneZoLogo.Name = "WelneZoLogo"
+        Me.WelneZoLogo.Size = New System.Drawing.Size(171, 61)
+        Me.WelneZoLogo.TabIndex = 269
+        Me.WelneZoLogo.TabStop = False
+        '
+        'RTBoxExerciseType
+        '
+        Me.RTBoxExerciseType.Location = New System.Drawing.Point(52, 126)
+        Me.RTBoxExerciseType.Name = "RTBoxExerciseType"
+        Me.RTBoxExerciseType.OcxState = CType(resources.GetObject("RTBoxExerciseType.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.RTBoxExerciseType.Size = New System.Drawing.Size(864, 307)
+        Me.RTBoxExerciseType.TabIndex = 0
+        '
+        'BtnRightAlt
+        '
+        Me.BtnRightAlt.BackgroundImage = CType(resources.GetObject("BtnRightAlt.BackgroundImage"), System.Drawing.Image)
+        Me.BtnRightAlt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnRightAlt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnRightAlt.Location = New System.Drawing.Point(637, 692)
+        Me.BtnRightAlt.Name = "BtnRightAlt"
+        Me.BtnRightAlt.Size = New System.Drawing.Size(60, 55)
+        Me.BtnRightAlt.TabIndex = 333
+        Me.BtnRightAlt.UseVisualStyleBackColor = True
+        '
+        'BtnEnter
+        '
+        Me.BtnEnter.BackgroundImage = CType(resources.GetObject("BtnEnter.BackgroundImage"), System.Drawing.Image)
+        Me.BtnEnter.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnEnter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnEnter.Location = New System.Drawing.Point(768, 584)
+        Me.BtnEnter.Name = "BtnEnter"
+        Me.BtnEnter.Size = New System.Drawing.Size(105, 51)
+        Me.BtnEnter.TabIndex = 332
+        Me.BtnEnter.UseVisualStyleBackColor = True
+        '
+        'BtnRightCtrl
+        '
+        Me.BtnRightCtrl.BackgroundImage = CType(resources.GetObject("BtnRightCtrl.BackgroundImage"), System.Drawing.Image)
+        Me.BtnRightCtrl.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnRightCtrl.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnRightCtrl.Location = New System.Drawing.Point(817, 692)
+        Me.BtnRightCtrl.Name = "BtnRightCtrl"
+        Me.BtnRightCtrl.Size = New System.Drawing.Size(57, 55)
+        Me.BtnRightCtrl.TabIndex = 331
+        Me.BtnRightCtrl.UseVisualStyleBackColor = True
+        '
+        'BtnContextMenu
+        '
+        Me.BtnContextMenu.BackgroundImage = CType(resources.GetObject("BtnContextMenu.BackgroundImage"), System.Drawing.Image)
+        Me.BtnContextMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnContextMenu.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnContextMenu.Location = New System.Drawing.Point(759, 692)
+        Me.BtnContextMenu.Name = "BtnContextMenu"
+        Me.BtnContextMenu.Size = New System.Drawing.Size(55, 55)
+        Me.BtnContextMenu.TabIndex = 330
+        Me.BtnContextMenu.UseVisualStyleBackColor = True
+        '
+        'BtnRightWindow
+        '
+        Me.BtnRightWindow.BackgroundImage = CType(resources.GetObject("BtnRightWindow.BackgroundImage"), System.Drawing.Image)
+        Me.BtnRightWindow.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnRightWindow.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnRightWindow.Location = New System.Drawing.Point(700, 692)
+        Me.BtnRightWindow.Name = "BtnRightWindow"
+        Me.BtnRightWindow.Size = New System.Drawing.Size(56, 55)
+        Me.BtnRightWindow.TabIndex = 329
+        Me.BtnRightWindow.UseVisualStyleBackColor = True
+        '
+        'BtnSpace
+        '
+        Me.BtnSpace.BackgroundImage = CType(resources.GetObject("BtnSpace.BackgroundImage"), System.Drawing.Image)
+        Me.BtnSpace.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnSpace.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnSpace.Location = New System.Drawing.Point(277, 692)
+        Me.BtnSpace.Name = "BtnSpace"
+        Me.BtnSpace.Size = New System.Drawing.Size(357, 55)
+        Me.BtnSpace.TabIndex = 328
+        Me.BtnSpace.UseVisualStyleBackColor = True
+        '
+        'BtnLeftAlt
+        '
+        Me.BtnLeftAlt.BackgroundImage = CType(resources.GetObject("BtnLeftAlt.BackgroundImage"), System.Drawing.Image)
+        Me.BtnLeftAlt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnLeftAlt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnLeftAlt.Location = New System.Drawing.Point(215, 692)
+        Me.BtnLeftAlt.Name = "BtnLeftAlt"
+        Me.BtnLeftAlt.Size = New System.Drawing.Size(59, 55)
+        Me.BtnLeftAlt.TabIndex = 327
+        Me.BtnLeftAlt.UseVisualStyleBackColor = True
+        '
+        'BtnLeftWindow
+        '
+        Me.BtnLeftWindow.BackgroundImage = CType(resources.GetObject("BtnLeftWindow.BackgroundImage"), System.Drawing.Image)
+        Me.BtnLeftWindow.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnLeftWindow.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnLeftWindow.Location = New System.Drawing.Point(152, 692)
+        Me.BtnLeftWindow.Name = "BtnLeftWindow"
+        Me.BtnLeftWindow.Size = New System.Drawing.Size(60, 55)
+        Me.BtnLeftWindow.TabIndex = 326
+        Me.BtnLeftWindow.UseVisualStyleBackColor = True
+        '
+        'BtnLeftCtrl
+        '
+        Me.BtnLeftCtrl.BackgroundImage = CType(resources.GetObject("BtnLeftCtrl.BackgroundImage"), System.Drawing.Image)
+        Me.BtnLeftCtrl.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnLeftCtrl.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnLeftCtrl.Location = New System.Drawing.Point(91, 692)
+        Me.BtnLeftCtrl.Name = "BtnLeftCtrl"
+        Me.BtnLeftCtrl.Size = New System.Drawing.Size(58, 55)
+        Me.BtnLeftCtrl.TabIndex = 325
+        Me.BtnLeftCtrl.UseVisualStyleBackColor = True
+        '
+        'BtnRightShift
+        '
+        Me.BtnRightShift.BackgroundImage = CType(resources.GetObject("BtnRightShift.BackgroundImage"), System.Drawing.Image)
+        Me.BtnRightShift.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnRightShift.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnRightShift.Location = New System.Drawing.Point(736, 638)
+        Me.BtnRightShift.Name = "BtnRightShift"
+        Me.BtnRightShift.Size = New System.Drawing.Size(137, 51)
+        Me.BtnRightShift.TabIndex = 324
+        Me.BtnRightShift.UseVisualStyleBackColor = True
+        '
+        'BtnLeftShift
+        '
+        Me.BtnLeftShift.BackgroundImage = CType(resources.GetObject("BtnLeftShift.BackgroundImage"), System.Drawing.Image)
+        Me.BtnLeftShift.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnLeftShift.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnLeftShift.Location = New System.Drawing.Point(92, 638)
+        Me.BtnLeftShift.Name = "BtnLeftShift"
+        Me.BtnLeftShift.Size = New System.Drawing.Size(91, 51)
+        Me.BtnLeftShift.TabIndex = 323
+        Me.BtnLeftShift.UseVisualStyleBackColor = True
+        '
+        'BtnPipe
+        '
+        Me.BtnPipe.BackgroundImage = CType(resources.GetObject("BtnPipe.BackgroundImage"), System.Drawing.Image)
+        Me.BtnPipe.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnPipe.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnPipe.Location = New System.Drawing.Point(822, 530)
+        Me.BtnPipe.Name = "BtnPipe"
+        Me.BtnPipe.Size = New System.Drawing.Size(52, 51)
+        Me.BtnPipe.TabIndex = 322
+        Me.BtnPipe.UseVisualStyleBackColor = True
+        '
+        'BtnBS
+        '
+        Me.BtnBS.BackgroundImage = CType(resources.GetObject("BtnBS.BackgroundImage"), System.Drawing.Image)
+        Me.BtnBS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnBS.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnBS.Location = New System.Drawing.Point(808, 476)
+        Me.BtnBS.Name = "BtnBS"
+        Me.BtnBS.Size = New System.Drawing.Size(65, 51)
+        Me.BtnBS.TabIndex = 321
+        Me.BtnBS.UseVisualStyleBackColor = True
+        '
+        'BtnPlus
+        '
+        Me.BtnPlus.BackgroundImage = CType(resources.GetObject("BtnPlus.BackgroundImage"), System.Drawing.Image)
+        Me.BtnPlus.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnPlus.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnPlus.Location = New System.Drawing.Point(753, 476)
+        Me.BtnPlus.Name = "BtnPlus"
+        Me.BtnPlus.Size = New System.Drawing.Size(51, 51)
+        Me.BtnPlus.TabIndex = 320
+        Me.BtnPlus.UseVisualStyleBackColor = True
+        '
+        'BtnMinus
+        '
+        Me.BtnMinus.BackgroundImage = CType(resources.GetObject("BtnMinus.BackgroundImage"), System.Drawing.Image)
+        Me.BtnMinus.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnMinus.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnMinus.Location = New System.Drawing.Point(698, 476)
+        Me.BtnMinus.Name = "BtnMinus"
+        Me.BtnMinus.Size = New System.Drawing.Size(51, 51)
+        Me.BtnMinus.TabIndex = 319
+        Me.BtnMinus.UseVisualStyleBackColor = True
+        '
+        'BtnRightBress
+        '
+        Me.BtnRightBress.BackgroundImage = My.Resources.RightBress
+        Me.BtnRightBress.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnRightBress.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnRightBress.Location = New System.Drawing.Point(767, 530)
+        Me.BtnRightBress.Name = "BtnRightBress"
+        Me.BtnRightBress.Size = New System.Drawing.Size(52, 51)
+        Me.BtnRightBress.TabIndex = 318
+        Me.BtnRightBress.UseVisualStyleBackColor = True
+        '
+        'BtnLeftBress
+        '
+        Me.BtnLeftBress.BackgroundImage = My.Resources.LeftBress
+        Me.BtnLeftBress.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnLeftBress.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnLeftBress.Location = New System.Drawing.Point(712, 530)
+        Me.BtnLeftBress.Name = "BtnLeftBress"
+        Me.BtnLeftBress.Size = New System.Drawing.Size(52, 51)
+        Me.BtnLeftBress.TabIndex = 317
+        Me.BtnLeftBress.UseVisualStyleBackColor = True
+        '
+        'BtnQuot
+        '
+        Me.BtnQuot.BackgroundImage = My.Resources.Quot
+        Me.BtnQuot.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnQuot.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnQuot.Location = New System.Drawing.Point(713, 584)
+        Me.BtnQuot.Name = "BtnQuot"
+        Me.BtnQuot.Size = New System.Drawing.Size(52, 51)
+        Me.BtnQuot.TabIndex = 316
+        Me.BtnQuot.UseVisualStyleBackColor = True
+        '
+        'BtnCaps
+        '
+        Me.BtnCaps.BackgroundImage = CType(resources.GetObject("BtnCaps.BackgroundImage"), System.Drawing.Image)
+        Me.BtnCaps.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnCaps.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnCaps.Location = New System.Drawing.Point(92, 584)
+        Me.BtnCaps.Name = "BtnCaps"
+        Me.BtnCaps.Size = New System.Drawing.Size(68, 51)
+        Me.BtnCaps.TabIndex = 315
+        Me.BtnCaps.UseVisualStyleBackColor = True
+        '
+        'BtnTab
+        '
+        Me.BtnTab.BackgroundImage = CType(resources.GetObject("BtnTab.BackgroundImage"), System.Drawing.Image)
+        Me.BtnTab.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnTab.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnTab.Location = New System.Drawing.Point(93, 530)
+        Me.BtnTab.Name = "BtnTab"
+        Me.BtnTab.Size = New System.Drawing.Size(66, 51)
+        Me.BtnTab.TabIndex = 314
+        Me.BtnTab.UseVisualStyleBackColor = True
+        '
+        'BtnTiled
+        '
+        Me.BtnTiled.BackgroundImage = CType(resources.GetObject("BtnTiled.BackgroundImage"), System.Drawing.Image)
+        Me.BtnTiled.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnTiled.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnTiled.Location = New System.Drawing.Point(93, 476)
+        Me.BtnTiled.Name = "BtnTiled"
+        Me.BtnTiled.Size = New System.Drawing.Size(51, 51)
+        Me.BtnTiled.TabIndex = 313
+        Me.BtnTiled.UseVisualStyleBackColor = True
+        '
+        'BtnQueMark
+        '
+        Me.BtnQueMark.BackgroundImage = My.Resources.QueMark
+        Me.BtnQueMark.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnQueMark.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnQueMark.Location = New System.Drawing.Point(681, 638)
+        Me.BtnQueMark.Name = "BtnQueMark"
+        Me.BtnQueMark.Size = New System.Drawing.Size(52, 51)
+        Me.BtnQueMark.TabIndex = 312
+        Me.BtnQueMark.UseVisualStyleBackColor = True
+        '
+        'BtnGreaterThan
+        '
+        Me.BtnGreaterThan.BackgroundImage = My.Resources.GraterThan
+        Me.BtnGreaterThan.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnGreaterThan.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnGreaterThan.Location = New System.Drawing.Point(626, 638)
+        Me.BtnGreaterThan.Name = "BtnGreaterThan"
+        Me.BtnGreaterThan.Size = New System.Drawing.Size(52, 51)
+        Me.BtnGreaterThan.TabIndex = 311
+        Me.BtnGreaterThan.UseVisualStyleBackColor = True
+        '
+        'BtnLessThan
+        '
+        Me.BtnLessThan.BackgroundImage = My.Resources.LessThan
+        Me.BtnLessThan.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnLessThan.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnLessThan.Location = New System.Drawing.Point(571, 638)
+        Me.BtnLessThan.Name = "BtnLessThan"
+        Me.BtnLessThan.Size = New System.Drawing.Size(52, 51)
+        Me.BtnLessThan.TabIndex = 310
+        Me.BtnLessThan.UseVisualStyleBackColor = True
+        '
+        'BtnM
+        '
+        Me.BtnM.BackgroundImage = My.Resources.M
+        Me.BtnM.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnM.Location = New System.Drawing.Point(516, 638)
+        Me.BtnM.Name = "BtnM"
+        Me.BtnM.Size = New System.Drawing.Size(52, 51)
+        Me.BtnM.TabIndex = 309
+        Me.BtnM.UseVisualStyleBackColor = True
+        '
+        'BtnN
+        '
+        Me.BtnN.BackgroundImage = My.Resources.N
+        Me.BtnN.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnN.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnN.Location = New System.Drawing.Point(461, 638)
+        Me.BtnN.Name = "BtnN"
+        Me.BtnN.Size = New System.Drawing.Size(52, 51)
+        Me.BtnN.TabIndex = 308
+        Me.BtnN.UseVisualStyleBackColor = True
+        '
+        'BtnB
+        '
+        Me.BtnB.BackgroundImage = My.Resources.B
+        Me.BtnB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnB.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnB.Location = New System.Drawing.Point(406, 638)
+        Me.BtnB.Name = "BtnB"
+        Me.BtnB.Size = New System.Drawing.Size(52, 51)
+        Me.BtnB.TabIndex = 307
+        Me.BtnB.UseVisualStyleBackColor = True
+        '
+        'BtnV
+        '
+        Me.BtnV.BackgroundImage = My.Resources.V
+        Me.BtnV.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnV.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnV.Location = New System.Drawing.Point(351, 638)
+        Me.BtnV.Name = "BtnV"
+        Me.BtnV.Size = New System.Drawing.Size(52, 51)
+        Me.BtnV.TabIndex = 306
+        Me.BtnV.UseVisualStyleBackColor = True
+        '
+        'BtnC
+        '
+        Me.BtnC.BackgroundImage = My.Resources.C
+        Me.BtnC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnC.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnC.Location = New System.Drawing.Point(296, 638)
+        Me.BtnC.Name = "BtnC"
+        Me.BtnC.Size = New System.Drawing.Size(52, 51)
+        Me.BtnC.TabIndex = 305
+        Me.BtnC.UseVisualStyleBackColor = True
+        '
+        'BtnX
+        '
+        Me.BtnX.BackgroundImage = My.Resources.X
+        Me.BtnX.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnX.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnX.Location = New System.Drawing.Point(241, 638)
+        Me.BtnX.Name = "BtnX"
+        Me.BtnX.Size = New System.Drawing.Size(52, 51)
+        Me.BtnX.TabIndex = 304
+        Me.BtnX.UseVisualStyleBackColor = True
+        '
+        'BtnZ
+        '
+        Me.BtnZ.BackgroundImage = My.Resources.Z
+        Me.BtnZ.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnZ.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnZ.Location = New System.Drawing.Point(186, 638)
+        Me.BtnZ.Name = "BtnZ"
+        Me.BtnZ.Size = New System.Drawing.Size(52, 51)
+        Me.BtnZ.TabIndex = 303
+        Me.BtnZ.UseVisualStyleBackColor = True
+        '
+        'BtnColon
+        '
+        Me.BtnColon.BackgroundImage = My.Resources.Colon
+        Me.BtnColon.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnColon.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnColon.Location = New System.Drawing.Point(658, 584)
+        Me.BtnColon.Name = "BtnColon"
+        Me.BtnColon.Size = New System.Drawing.Size(52, 51)
+        Me.BtnColon.TabIndex = 302
+        Me.BtnColon.UseVisualStyleBackColor = True
+        '
+        'BtnL
+        '
+        Me.BtnL.BackgroundImage = My.Resources.L
+        Me.BtnL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnL.Location = New System.Drawing.Point(602, 584)
+        Me.BtnL.Name = "BtnL"
+        Me.BtnL.Size = New System.Drawing.Size(52, 51)
+        Me.BtnL.TabIndex = 301
+        Me.BtnL.UseVisualStyleBackColor = True
+        '
+        'BtnK
+        '
+        Me.BtnK.BackgroundImage = My.Resources.K
+        Me.BtnK.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnK.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnK.Location = New System.Drawing.Point(547, 584)
+        Me.BtnK.Name = "BtnK"
+        Me.BtnK.Size = New System.Drawing.Size(52, 51)
+        Me.BtnK.TabIndex = 300
+        Me.BtnK.UseVisualStyleBackColor = True
+        '
+        'BtnJ
+        '
+        Me.BtnJ.BackgroundImage = My.Resources.J
+        Me.BtnJ.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnJ.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnJ.Location = New System.Drawing.Point(492, 584)
+        Me.BtnJ.Name = "BtnJ"
+        Me.BtnJ.Size = New System.Drawing.Size(52, 51)
+        Me.BtnJ.TabIndex = 299
+        Me.BtnJ.UseVisualStyleBackColor = True
+        '
+        'BtnH
+        '
+        Me.BtnH.BackgroundImage = My.Resources.H
+        Me.BtnH.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnH.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnH.Location = New System.Drawing.Point(437, 584)
+        Me.BtnH.Name = "BtnH"
+        Me.BtnH.Size = New System.Drawing.Size(52, 51)
+        Me.BtnH.TabIndex = 298
+        Me.BtnH.UseVisualStyleBackColor = True
+        '
+        'BtnG
+        '
+        Me.BtnG.BackgroundImage = My.Resources.G
+        Me.BtnG.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnG.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnG.Location = New System.Drawing.Point(382, 584)
+        Me.BtnG.Name = "BtnG"
+        Me.BtnG.Size = New System.Drawing.Size(52, 51)
+        Me.BtnG.TabIndex = 297
+        Me.BtnG.UseVisualStyleBackColor = True
+        '
+        'BtnF
+        '
+        Me.BtnF.BackgroundImage = My.Resources.F
+        Me.BtnF.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnF.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnF.Location = New System.Drawing.Point(327, 584)
+        Me.BtnF.Name = "BtnF"
+        Me.BtnF.Size = New System.Drawing.Size(52, 51)
+        Me.BtnF.TabIndex = 296
+        Me.BtnF.UseVisualStyleBackColor = True
+        '
+        'BtnD
+        '
+        Me.BtnD.BackgroundImage = My.Resources.D
+        Me.BtnD.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnD.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnD.Location = New System.Drawing.Point(272, 584)
+        Me.BtnD.Name = "BtnD"
+        Me.BtnD.Size = New System.Drawing.Size(52, 51)
+        Me.BtnD.TabIndex = 295
+        Me.BtnD.UseVisualStyleBackColor = True
+        '
+        'BtnS
+        '
+        Me.BtnS.BackgroundImage = My.Resources.S
+        Me.BtnS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnS.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnS.Location = New System.Drawing.Point(217, 584)
+        Me.BtnS.Name = "BtnS"
+        Me.BtnS.Size = New System.Drawing.Size(52, 51)
+        Me.BtnS.TabIndex = 294
+        Me.BtnS.UseVisualStyleBackColor = True
+        '
+        'BtnA
+        '
+        Me.BtnA.BackgroundImage = My.Resources.A
+        Me.BtnA.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnA.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnA.Location = New System.Drawing.Point(163, 584)
+        Me.BtnA.Name = "BtnA"
+        Me.BtnA.Size = New System.Drawing.Size(52, 51)
+        Me.BtnA.TabIndex = 293
+        Me.BtnA.UseVisualStyleBackColor = True
+        '
+        'BtnP
+        '
+        Me.BtnP.BackgroundImage = My.Resources.P
+        Me.BtnP.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnP.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnP.Location = New System.Drawing.Point(657, 530)
+        Me.BtnP.Name = "BtnP"
+        Me.BtnP.Size = New System.Drawing.Size(52, 51)
+        Me.BtnP.TabIndex = 292
+        Me.BtnP.UseVisualStyleBackColor = True
+        '
+        'BtnO
+        '
+        Me.BtnO.BackgroundImage = My.Resources.O
+        Me.BtnO.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnO.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnO.Location = New System.Drawing.Point(602, 530)
+        Me.BtnO.Name = "BtnO"
+        Me.BtnO.Size = New System.Drawing.Size(52, 51)
+        Me.BtnO.TabIndex = 291
+        Me.BtnO.UseVisualStyleBackColor = True
+        '
+        'BtnI
+        '
+        Me.BtnI.BackgroundImage = My.Resources.I
+        Me.BtnI.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnI.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnI.Location = New System.Drawing.Point(547, 530)
+        Me.BtnI.Name = "BtnI"
+        Me.BtnI.Size = New System.Drawing.Size(52, 51)
+        Me.BtnI.TabIndex = 290
+        Me.BtnI.UseVisualStyleBackColor = True
+        '
+        'BtnU
+        '
+        Me.BtnU.BackgroundImage = My.Resources.U
+        Me.BtnU.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnU.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnU.Location = New System.Drawing.Point(492, 530)
+        Me.BtnU.Name = "BtnU"
+        Me.BtnU.Size = New System.Drawing.Size(52, 51)
+        Me.BtnU.TabIndex = 289
+        Me.BtnU.UseVisualStyleBackColor = True
+        '
+        'BtnY
+        '
+        Me.BtnY.BackgroundImage = My.Resources.Y
+        Me.BtnY.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnY.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnY.Location = New System.Drawing.Point(437, 530)
+        Me.BtnY.Name = "BtnY"
+        Me.BtnY.Size = New System.Drawing.Size(52, 51)
+        Me.BtnY.TabIndex = 288
+        Me.BtnY.UseVisualStyleBackColor = True
+        '
+        'BtnT
+        '
+        Me.BtnT.BackgroundImage = My.Resources.T
+        Me.BtnT.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnT.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnT.Location = New System.Drawing.Point(382, 530)
+        Me.BtnT.Name = "BtnT"
+        Me.BtnT.Size = New System.Drawing.Size(52, 51)
+        Me.BtnT.TabIndex = 287
+        Me.BtnT.UseVisualStyleBackColor = True
+        '
+        'BtnR
+        '
+        Me.BtnR.BackgroundImage = My.Resources.R
+        Me.BtnR.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnR.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnR.Location = New System.Drawing.Point(327, 530)
+        Me.BtnR.Name = "BtnR"
+        Me.BtnR.Size = New System.Drawing.Size(52, 51)
+        Me.BtnR.TabIndex = 286
+        Me.BtnR.UseVisualStyleBackColor = True
+        '
+        'BtnE
+        '
+        Me.BtnE.BackgroundImage = My.Resources.E
+        Me.BtnE.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnE.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnE.Location = New System.Drawing.Point(272, 530)
+        Me.BtnE.Name = "BtnE"
+        Me.BtnE.Size = New System.Drawing.Size(52, 51)
+        Me.BtnE.TabIndex = 285
+        Me.BtnE.UseVisualStyleBackColor = True
+        '
+        'BtnW
+        '
+        Me.BtnW.BackgroundImage = My.Resources.W
+        Me.BtnW.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnW.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnW.Location = New System.Drawing.Point(217, 530)
+        Me.BtnW.Name = "BtnW"
+        Me.BtnW.Size = New System.Drawing.Size(52, 51)
+        Me.BtnW.TabIndex = 284
+        Me.BtnW.UseVisualStyleBackColor = True
+        '
+        'BtnQ
+        '
+        Me.BtnQ.BackgroundImage = My.Resources.Q
+        Me.BtnQ.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnQ.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnQ.Location = New System.Drawing.Point(162, 530)
+        Me.BtnQ.Name = "BtnQ"
+        Me.BtnQ.Size = New System.Drawing.Size(52, 51)
+        Me.BtnQ.TabIndex = 283
+        Me.BtnQ.UseVisualStyleBackColor = True
+        '
+        'Btn0
+        '
+        Me.Btn0.BackgroundImage = CType(resources.GetObject("Btn0.BackgroundImage"), System.Drawing.Image)
+        Me.Btn0.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn0.Location = New System.Drawing.Point(643, 476)
+        Me.Btn0.Name = "Btn0"
+        Me.Btn0.Size = New System.Drawing.Size(51, 51)
+        Me.Btn0.TabIndex = 282
+        Me.Btn0.UseVisualStyleBackColor = True
+        '
+        'Btn9
+        '
+        Me.Btn9.BackgroundImage = CType(resources.GetObject("Btn9.BackgroundImage"), System.Drawing.Image)
+        Me.Btn9.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn9.Location = New System.Drawing.Point(588, 476)
+        Me.Btn9.Name = "Btn9"
+        Me.Btn9.Size = New System.Drawing.Size(51, 51)
+        Me.Btn9.TabIndex = 281
+        Me.Btn9.UseVisualStyleBackColor = True
+        '
+        'Btn8
+        '
+        Me.Btn8.BackgroundImage = CType(resources.GetObject("Btn8.BackgroundImage"), System.Drawing.Image)
+        Me.Btn8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn8.Location = New System.Drawing.Point(533, 476)
+        Me.Btn8.Name = "Btn8"
+        Me.Btn8.Size = New System.Drawing.Size(51, 51)
+        Me.Btn8.TabIndex = 280
+        Me.Btn8.UseVisualStyleBackColor = True
+        '
+        'Btn7
+        '
+        Me.Btn7.BackgroundImage = CType(resources.GetObject("Btn7.BackgroundImage"), System.Drawing.Image)
+        Me.Btn7.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn7.Location = New System.Drawing.Point(478, 476)
+        Me.Btn7.Name = "Btn7"
+        Me.Btn7.Size = New System.Drawing.Size(51, 51)
+        Me.Btn7.TabIndex = 279
+        Me.Btn7.UseVisualStyleBackColor = True
+        '
+        'Btn6
+        '
+        Me.Btn6.BackgroundImage = CType(resources.GetObject("Btn6.BackgroundImage"), System.Drawing.Image)
+        Me.Btn6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn6.Location = New System.Drawing.Point(423, 476)
+        Me.Btn6.Name = "Btn6"
+        Me.Btn6.Size = New System.Drawing.Size(51, 51)
+        Me.Btn6.TabIndex = 278
+        Me.Btn6.UseVisualStyleBackColor = True
+        '
+        'Btn5
+        '
+        Me.Btn5.BackgroundImage = CType(resources.GetObject("Btn5.BackgroundImage"), System.Drawing.Image)
+        Me.Btn5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn5.Location = New System.Drawing.Point(368, 476)
+        Me.Btn5.Name = "Btn5"
+        Me.Btn5.Size = New System.Drawing.Size(51, 51)
+        Me.Btn5.TabIndex = 277
+        Me.Btn5.UseVisualStyleBackColor = True
+        '
+        'Btn4
+        '
+        Me.Btn4.BackgroundImage = CType(resources.GetObject("Btn4.BackgroundImage"), System.Drawing.Image)
+        Me.Btn4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn4.Location = New System.Drawing.Point(313, 476)
+        Me.Btn4.Name = "Btn4"
+        Me.Btn4.Size = New System.Drawing.Size(51, 51)
+        Me.Btn4.TabIndex = 276
+        Me.Btn4.UseVisualStyleBackColor = True
+        '
+        'Btn3
+        '
+        Me.Btn3.BackgroundImage = CType(resources.GetObject("Btn3.BackgroundImage"), System.Drawing.Image)
+        Me.Btn3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn3.Location = New System.Drawing.Point(258, 476)
+        Me.Btn3.Name = "Btn3"
+        Me.Btn3.Size = New System.Drawing.Size(51, 51)
+        Me.Btn3.TabIndex = 275
+        Me.Btn3.UseVisualStyleBackColor = True
+        '
+        'Btn2
+        '
+        Me.Btn2.BackgroundImage = CType(resources.GetObject("Btn2.BackgroundImage"), System.Drawing.Image)
+        Me.Btn2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn2.Location = New System.Drawing.Point(203, 476)
+        Me.Btn2.Name = "Btn2"
+        Me.Btn2.Size = New System.Drawing.Size(51, 51)
+        Me.Btn2.TabIndex = 274
+        Me.Btn2.UseVisualStyleBackColor = True
+        '
+        'Btn1
+        '
+        Me.Btn1.BackgroundImage = CType(resources.GetObject("Btn1.BackgroundImage"), System.Drawing.Image)
+        Me.Btn1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Btn1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn1.Location = New System.Drawing.Point(148, 476)
+        Me.Btn1.Name = "Btn1"
+        Me.Btn1.Size = New System.Drawing.Size(51, 51)
+        Me.Btn1.TabIndex = 273
+        Me.Btn1.UseVisualStyleBackColor = True
+        '
+        'FreeMindTypingForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.BackgroundImage = My.Resources.BasicRowBG1
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ClientSize = New System.Drawing.Size(1270, 770)
+        Me.Controls.Add(Me.BtnRightAlt)
+        Me.Controls.Add(Me.BtnEnter)
+        Me.Controls.Add(Me.BtnRightCtrl)
+        Me.Controls.Add(Me.BtnContextMenu)
+        Me.Controls.Add(Me.BtnRightWindow)
+        Me.Controls.Add(Me.BtnSpace)
+        Me.Controls.Add(Me.BtnLeftAlt)
+        Me.Controls.Add(Me.BtnLeftWindow)
+        Me.Controls.Add(Me.BtnLeftCtrl)
+        Me.Controls.Add(Me.BtnRightShift)
+        Me.Controls.Add(Me.BtnLeftShift)
+        Me.Controls.Add(Me.BtnPipe)
+        Me.Controls.Add(Me.BtnBS)
+        Me.Controls.Add(Me.BtnPlus)
+        Me.Controls.Add(Me.BtnMinus)
+        Me.Controls.Add(Me.BtnRightBress)
+        Me.Controls.Add(Me.BtnLeftBress)
+        Me.Controls.Add(Me.BtnQuot)
+        Me.Controls.Add(Me.BtnCaps)
+        Me.Controls.Add(Me.BtnTab)
+        Me.Controls.Add(Me.BtnTiled)
+        Me.Controls.Add(Me.BtnQueMark)
+        Me.Controls.Add(Me.BtnGreaterThan)
+        Me.Controls.Add(Me.BtnLessThan)
+        Me.Controls.Add(Me.BtnM)
+        Me.Controls.Add(Me.BtnN)
+        Me.Controls.Add(Me.BtnB)
+        Me.Controls.Add(Me.BtnV)
+        Me.Controls.Add(Me.BtnC)
+        Me.Controls.Add(Me.BtnX)
+        Me.Controls.Add(Me.BtnZ)
+        Me.Controls.Add(Me.BtnColon)
+        Me.Controls.Add(Me.BtnL)
+        Me.Controls.Add(Me.BtnK)
+        Me.Controls.Add(Me.BtnJ)
+        Me.Controls.Add(Me.BtnH)
+        Me.Controls.Add(Me.BtnG)
+        Me.Controls.Add(Me.BtnF)
+        Me.Controls.Add(Me.BtnD)
+        Me.Controls.Add(Me.BtnS)
+        Me.Controls.Add(Me.BtnA)
+        Me.Controls.Add(Me.BtnP)
+        Me.Controls.Add(Me.BtnO)
+        Me.Controls.Add(Me.BtnI)
+        Me.Controls.Add(Me.BtnU)
+        Me.Controls.Add(Me.BtnY)
+        Me.Controls.Add(Me.BtnT)
+        Me.Controls.Add(Me.BtnR)
+        Me.Controls.Add(Me.BtnE)
+        Me.Controls.Add(Me.BtnW)
+        Me.Controls.Add(Me.BtnQ)
+        Me.Controls.Add(Me.Btn0)
+        Me.Controls.Add(Me.Btn9)
+        Me.Controls.Add(Me.Btn8)
+        Me.Controls.Add(Me.Btn7)
+        Me.Controls.Add(Me.Btn6)
+        Me.Controls.Add(Me.Btn5)
+        Me.Controls.Add(Me.Btn4)
+        Me.Controls.Add(Me.Btn3)
+        Me.Controls.Add(Me.Btn2)
+        Me.Controls.Add(Me.Btn1)
+        Me.Controls.Add(Me.RTBoxExerciseType)
+        Me.Controls.Add(Me.InstitueLogo)
+        Me.Controls.Add(Me.BtnNext)
+        Me.Controls.Add(Me.BtnCancel)
+        Me.Controls.Add(Me.WelneZoLogo)
+        Me.Controls.Add(Me.LblTimeUsed)
+        Me.Controls.Add(Me.BtnSaveAs)
+        Me.Controls.Add(Me.BtnSave)
+        Me.Controls.Add(Me.BtnClose)
+        Me.Controls.Add(Me.BtnTemp)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "FreeMindTypingForm"
+        Me.Text = "FreeMindTypingForm"
+        CType(Me.InstitueLogo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.WelneZoLogo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RTBoxExerciseType, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents BtnTemp As System.Windows.Forms.Button
+    Friend WithEvents BtnClose As System.Windows.Forms.Button
+    Friend WithEvents BtnSave As System.Windows.Forms.Button
+    Friend WithEvents BtnSaveAs As System.Windows.Forms.Button
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents LblTimeUsed As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents InstitueLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnNext As System.Windows.Forms.Button
+    Friend WithEvents BtnCancel As System.Windows.Forms.Button
+    Friend WithEvents WelneZoLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents RTBoxExerciseType As AxRichTextLib.AxRichTextBox
+    Friend WithEvents BtnRightAlt As System.Windows.Forms.Button
+    Friend WithEvents BtnEnter As System.Windows.Forms.Button
+    Friend WithEvents BtnRightCtrl As System.Windows.Forms.Button
+    Friend WithEvents BtnContextMenu As System.Windows.Forms.Button
+    Friend WithEvents BtnRightWindow As System.Windows.Forms.Button
+    Friend WithEvents BtnSpace As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftAlt As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftWindow As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftCtrl As System.Windows.Forms.Button
+    Friend WithEvents BtnRightShift As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftShift As System.Windows.Forms.Button
+    Friend WithEvents BtnPipe As System.Windows.Forms.Button
+    Friend WithEvents BtnBS As System.Windows.Forms.Button
+    Friend WithEvents BtnPlus As System.Windows.Forms.Button
+    Friend WithEvents BtnMinus As System.Windows.Forms.Button
+    Friend WithEvents BtnRightBress As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftBress As System.Windows.Forms.Button
+    Friend WithEvents BtnQuot As System.Windows.Forms.Button
+    Friend WithEvents BtnCaps As System.Windows.Forms.Button
+    Friend WithEvents BtnTab As System.Windows.Forms.Button
+    Friend WithEvents BtnTiled As System.Windows.Forms.Button
+    Friend WithEvents BtnQueMark As System.Windows.Forms.Button
+    Friend WithEvents BtnGreaterThan As System.Windows.Forms.Button
+    Friend WithEvents BtnLessThan As System.Windows.Forms.Button
+    Friend WithEvents BtnM As System.Windows.Forms.Button
+    Friend WithEvents BtnN As System.Windows.Forms.Button
+    Friend WithEvents BtnB As System.Windows.Forms.Button
+    Friend WithEvents BtnV As System.Windows.Forms.Button
+    Friend WithEvents BtnC As System.Windows.Forms.Button
+    Friend WithEvents BtnX As System.Windows.Forms.Button
+    Friend WithEvents BtnZ As System.Windows.Forms.Button
+    Friend WithEvents BtnColon As System.Windows.Forms.Button
+    Friend WithEvents BtnL As System.Windows.Forms.Button
+    Friend WithEvents BtnK As System.Windows.Forms.Button
+    Friend WithEvents BtnJ As System.Windows.Forms.Button
+    Friend WithEvents BtnH As System.Windows.Forms.Button
+    Friend WithEvents BtnG As System.Windows.Forms.Button
+    Friend WithEvents BtnF As System.Windows.Forms.Button
+    Friend WithEvents BtnD As System.Windows.Forms.Button
+    Friend WithEvents BtnS As System.Windows.Forms.Button
+    Friend WithEvents BtnA As System.Windows.Forms.Button
+    Friend WithEvents BtnP As System.Windows.Forms.Button
+    Friend WithEvents BtnO As System.Windows.Forms.Button
+    Friend WithEvents BtnI As System.Windows.Forms.Button
+    Friend WithEvents BtnU As System.Windows.Forms.Button
+    Friend WithEvents BtnY As System.Windows.Forms.Button
+    Friend WithEvents BtnT As System.Windows.Forms.Button
+    Friend WithEvents BtnR As System.Windows.Forms.Button
+    Friend WithEvents BtnE As System.Windows.Forms.Button
+    Friend WithEvents BtnW As System.Windows.Forms.Button
+    Friend WithEvents BtnQ As System.Windows.Forms.Button
+    Friend WithEvents Btn0 As System.Windows.Forms.Button
+    Friend WithEvents Btn9 As System.Windows.Forms.Button
+    Friend WithEvents Btn8 As System.Windows.Forms.Button
+    Friend WithEvents Btn7 As System.Windows.Forms.Button
+    Friend WithEvents Btn6 As System.Windows.Forms.Button
+    Friend WithEvents Btn5 As System.Windows.Forms.Button
+    Friend WithEvents Btn4 As System.Windows.Forms.Button
+    Friend WithEvents Btn3 As System.Windows.Forms.Button
+    Friend WithEvents Btn2 As System.Windows.Forms.Button
+    Friend WithEvents Btn1 As System.Windows.Forms.Button
+End Class
