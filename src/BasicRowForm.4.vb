@@ -122,7 +122,7 @@ Partial Public Class BasicRowForm
         ' BtnTemp sits above the visible area but is still shown and enabled, so it can take focus
         ' and receive typing through its KeyPress handler. The key for the first character is
         ' highlighted before any press.
-        Blue_Key(Asc(Left(RTBoxExerciseText.Text, 1)))
+        Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
 
         'Put the form in the center of the parent form
         Me.MdiParent = MainMDIForm
@@ -134,7 +134,7 @@ Partial Public Class BasicRowForm
         ' returns of focus to BtnTemp leave the current marks alone.
         If start = 1 Then
             ClearKey()
-            Blue_Key(Asc(Left(RTBoxExerciseText.Text, 1)))
+            Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
             start = 0
         End If
 
@@ -148,14 +148,14 @@ Partial Public Class BasicRowForm
             textlen = Len(RTBoxExerciseText.Text)
             ' Character codes are compared exactly, so case matters. A capital in the drill needs
             ' Shift, and a lowercase press of the same letter counts as a wrong key.
-            If Asc(e.KeyChar) = Asc(Left(RTBoxExerciseText.Text, 1)) Then
+            If Asc(e.KeyChar) = Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)) Then
                 ' Drops the matched first character, so the box holds only what is still to be
                 ' typed. For example, "asdf" becomes "sdf".
-                RTBoxExerciseText.Text = Right(RTBoxExerciseText.Text, textlen - 1)
+                RTBoxExerciseText.Text = Microsoft.VisualBasic.Right(RTBoxExerciseText.Text, textlen - 1)
                 ' When the last character has been cleared there is no next key. ClearKey leaves
                 ' the keyboard unmarked, because Asc of an empty string would throw.
                 If Len(RTBoxExerciseText.Text) > 0 Then
-                    Blue_Key(Asc(Left(RTBoxExerciseText.Text, 1)))
+                    Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
                 Else
                     ClearKey()
                 End If
@@ -197,7 +197,7 @@ Partial Public Class BasicRowForm
                 ' they set. The expected character is still first in the text, so its key is
                 ' highlighted again.
                 ClearKey()
-                Blue_Key(Asc(Left(RTBoxExerciseText.Text, 1)))
+                Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
                 WrongKey(Asc(e.KeyChar))
             End If
             Check_End() 'sub is used to verify whether typing is over or not
@@ -213,10 +213,10 @@ Partial Public Class BasicRowForm
         TotalTypedCharacters = TotalTypedCharacters + 1 'Increasing with key press.
         If endnow = 0 Then
             textlen = Len(RTBoxExerciseText.Text)
-            If Asc(e.KeyChar) = Asc(Left(RTBoxExerciseText.Text, 1)) Then
-                RTBoxExerciseText.Text = Right(RTBoxExerciseText.Text, textlen - 1)
+            If Asc(e.KeyChar) = Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)) Then
+                RTBoxExerciseText.Text = Microsoft.VisualBasic.Right(RTBoxExerciseText.Text, textlen - 1)
                 If Len(RTBoxExerciseText.Text) > 0 Then
-                    Blue_Key(Asc(Left(RTBoxExerciseText.Text, 1)))
+                    Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
                 Else
                     ClearKey()
                 End If
@@ -249,7 +249,7 @@ Partial Public Class BasicRowForm
             Else
                 Check_End()
                 ClearKey()
-                Blue_Key(Asc(Left(RTBoxExerciseText.Text, 1)))
+                Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
                 WrongKey(Asc(e.KeyChar))
             End If
             Check_End() 'sub is used to verify whether typing is over or not

@@ -1,5 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class BasicRowForm
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -964,4 +977,16 @@ Partial Class BasicRowForm
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents BtnClose As System.Windows.Forms.Button
+    Friend WithEvents BtnTemp As System.Windows.Forms.Button
+    Friend WithEvents BtnRightAlt As System.Windows.Forms.Button
+    Friend WithEvents BtnRightCtrl As System.Windows.Forms.Button
+    Friend WithEvents BtnContextMenu As System.Windows.Forms.Button
+    Friend WithEvents BtnRightWindow As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftAlt As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftWindow As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftCtrl As System.Windows.Forms.Button
+    Friend WithEvents BtnRightShift As System.Windows.Forms.Button
+    Friend WithEvents BtnLeftShift As System.Windows.Forms.Button
+    Friend WithEvents BtnCaps As System.Windows.Forms.Button
 End Class

@@ -34,6 +34,13 @@ Partial Public Class BasicRowForm
     Private endnow As Integer   ' If endnow = 1 then Lesson is completed normally
     Private textlen As Integer
     Private which_hand As Integer
+    Private start As Integer
+    Private TotalCharacters As Long
+    Private TotalRightCharacters As Long
+    Private TotalTypedCharacters As Long
+    Private Completed As Integer
+    Private StartTime As Date
+    Private CurrentTime As Date
 
     ''' <summary>
     ''' Ends the lesson once the exercise box holds no text; otherwise does nothing.

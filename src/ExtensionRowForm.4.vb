@@ -127,8 +127,8 @@ Partial Public Class ExtensionRowForm
         TotalCharacters = Len(RTBoxExerciseText.Text)
         ' Starts at zero so nothing counts as done before the first correct key.
         TotalRightCharacters = 0
-        ' The ActiveX control's text colour is set through its AxHost base.
-        CType(RTBoxExerciseText, AxHost).ForeColor = Color.Black
+        ' The exercise text is drawn in black.
+        RTBoxExerciseText.ForeColor = Color.Black
         RTBoxExerciseText.Font = CreateFont(AppDomain.CurrentDomain.BaseDirectory & "Fonts\times.ttf", 35, FontStyle.Regular, GraphicsUnit.Point)
 
         ' BtnTemp is moved off-screen, out of sight, but it can still take focus and receive the

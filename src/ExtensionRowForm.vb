@@ -39,6 +39,9 @@ Partial Public Class ExtensionRowForm
     ''' next L5, and so on.
     ''' </summary>
     Dim which_hand As Integer
+    Dim start As Integer
+    Dim TotalCharacters As Long
+    Dim Completed As Integer
 
     ''' <summary>
     ''' When the exercise box holds no text, this flags the end and presses Next in code.

@@ -14,6 +14,13 @@ Module FontsModule
         PFC.AddFontFile(name)
         NewFont_FF = PFC.Families(0)
         CreateFont = New Font(NewFont_FF, size, style, unit)
+        ' Mono's libgdiplus cannot measure a font of a private collection (its height throws), so
+        ' there the installed font of the same family is used instead.
+        Try
+            CreateFont.GetHeight()
+        Catch ex As ArgumentException
+            CreateFont = New Font(NewFont_FF.Name, size, style, unit)
+        End Try
     End Function
 
 #End Region

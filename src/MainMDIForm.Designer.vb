@@ -25,7 +25,7 @@ Partial Class MainMDIForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
+        Me.AutoSize = False
         Me.BackColor = System.Drawing.Color.White
         Me.BackgroundImage = My.Resources.Resources.BasicRowBG1
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch

@@ -11,6 +11,17 @@ Partial Public Class TempExtensionRowForm
     Friend WithEvents BtnTemp As System.Windows.Forms.Button
 
     ''' <summary>
+    ''' Once the exercise box holds no text, sets endnow so later key presses are ignored. This
+    ''' form has no Next button to press.
+    ''' </summary>
+    Sub Check_End()
+        textlen = Len(RTBoxExerciseText.Text)
+        If textlen = 0 Then
+            endnow = 1
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Puts every key's background back to the image on the same-named button of
     ''' ImageCollectionForm1, which wipes any highlight or mistake mark left by Blue_Key or
     ''' WrongKey.

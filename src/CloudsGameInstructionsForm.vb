@@ -1,0 +1,32 @@
+Public Class CloudsGameInstructionsForm
+
+    Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
+        MenuForm.MdiParent = MainMDIForm
+        MenuForm.Show()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Escape also reaches here, since this is the form's CancelButton.
+    ''' </summary>
+    Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
+        MenuForm.MdiParent = MainMDIForm
+        MenuForm.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub BtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNext.Click
+        ' The game attaches itself to the main window when it is activated.
+        CloudsGameForm.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub CloudsGameInstructionsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PlaceTheFormInCenter(MainMDIForm, Me)
+    End Sub
+
+    Private Sub CloudsGameInstructionsForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        PlaceTheFormInCenter(MainMDIForm, Me)
+    End Sub
+
+End Class
