@@ -243,7 +243,7 @@ Partial Public Class BasicRowForm
             Btn8.BackgroundImage = ImageCollectionForm1.Btn8B.BackgroundImage
             BtnTemp.Focus()
         ElseIf KeyAscii = 43 Then
-            BtnMinus.BackgroundImage = ImageCollectionForm1.BtnMinusB.BackgroundImage
+            BtnPlus.BackgroundImage = ImageCollectionForm1.BtnPlusB.BackgroundImage
             BtnTemp.Focus()
         ElseIf KeyAscii = 44 Then
             ' The comma (44) and '<' (60) both light BtnLessThan, and the period (46) and '>' (62)
@@ -270,7 +270,7 @@ Partial Public Class BasicRowForm
             BtnLessThan.BackgroundImage = ImageCollectionForm1.BtnLessThanB.BackgroundImage
             BtnTemp.Focus()
         ElseIf KeyAscii = 61 Then
-            BtnMinus.BackgroundImage = ImageCollectionForm1.BtnMinusB.BackgroundImage
+            BtnPlus.BackgroundImage = ImageCollectionForm1.BtnPlusB.BackgroundImage
             BtnTemp.Focus()
         ElseIf KeyAscii = 62 Then
             BtnGreaterThan.BackgroundImage = ImageCollectionForm1.BtnGreaterThanB.BackgroundImage

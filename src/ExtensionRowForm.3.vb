@@ -246,8 +246,8 @@ Public Sub Blue_Key(ByVal KeyAscii As Integer)
             Btn8.BackgroundImage = ImageCollectionForm1.Btn8B.BackgroundImage
             BtnTemp.Focus()
         ElseIf (KeyAscii = 43) Then
-            ' BtnMinus is lit for four codes: 43 '+', 45 '-', 61 '=' and 95 '_'.
-            BtnMinus.BackgroundImage = ImageCollectionForm1.BtnMinusB.BackgroundImage
+            ' BtnPlus is lit for 43 '+' and 61 '=', BtnMinus for 45 '-' and 95 '_'.
+            BtnPlus.BackgroundImage = ImageCollectionForm1.BtnPlusB.BackgroundImage
             BtnTemp.Focus()
         ElseIf (KeyAscii = 44) Then
             ' Paired symbols share one button. 44 ',' and 60 '<' light BtnLessThan, 46 '.' and 62
@@ -274,7 +274,7 @@ Public Sub Blue_Key(ByVal KeyAscii As Integer)
             BtnLessThan.BackgroundImage = ImageCollectionForm1.BtnLessThanB.BackgroundImage
             BtnTemp.Focus()
         ElseIf (KeyAscii = 61) Then
-            BtnMinus.BackgroundImage = ImageCollectionForm1.BtnMinusB.BackgroundImage
+            BtnPlus.BackgroundImage = ImageCollectionForm1.BtnPlusB.BackgroundImage
             BtnTemp.Focus()
         ElseIf (KeyAscii = 62) Then
             BtnGreaterThan.BackgroundImage = ImageCollectionForm1.BtnGreaterThanB.BackgroundImage

@@ -559,54 +559,55 @@ Public Class MenuForm
 
             If MainModule.lesson_no = 1 Then
                 Which_Para = 1
-                ' Bubbles, Word Tris, Free Mind Typing and the completion form are opened inside
-                ' MainMDIForm. The other exercise forms are shown without an MDI parent.
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                ' The instruction screens, Free Mind Typing and the completion form are opened
+                ' inside MainMDIForm. The other exercise forms attach themselves to it when they
+                ' load or activate.
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 2 Then
                 Which_Para = 2
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 3 Then
                 Which_Para = 3
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 4 Then
                 Which_Para = 4
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 5 Then
                 Which_Para = 5
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 6 Then
                 Which_Para = 6
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 7 Then
                 Which_Para = 7
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 8 Then
                 Which_Para = 8
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 9 Then
                 Which_Para = 9
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 10 Then
                 Which_Para = 10
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 11 Then
                 Which_Para = 11
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 12 Then
                 Which_Para = 12
-                BubblesGameForm.MdiParent = MainMDIForm
-                BubblesGameForm.Show()
+                BubblesGameInstructionsForm.MdiParent = MainMDIForm
+                BubblesGameInstructionsForm.Show()
             End If
         Else
             LicenceForm.ShowDialog()
@@ -623,40 +624,52 @@ Public Class MenuForm
 
             If MainModule.lesson_no = 1 Then
                 Which_Para = 1
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 2 Then
                 Which_Para = 2
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 3 Then
                 Which_Para = 3
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 4 Then
                 Which_Para = 4
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 5 Then
                 Which_Para = 5
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 6 Then
                 Which_Para = 6
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 7 Then
                 Which_Para = 7
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 8 Then
                 Which_Para = 8
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 9 Then
                 Which_Para = 9
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 10 Then
                 Which_Para = 10
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 11 Then
                 Which_Para = 11
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 12 Then
                 Which_Para = 12
-                CloudsGameForm.Show()
+                CloudsGameInstructionsForm.MdiParent = MainMDIForm
+                CloudsGameInstructionsForm.Show()
             End If
         Else
             LicenceForm.ShowDialog()
@@ -673,52 +686,52 @@ Public Class MenuForm
 
             If MainModule.lesson_no = 1 Then
                 Which_Para = 1
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no <= 2 Then
                 Which_Para = 2
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 3 Then
                 Which_Para = 3
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 4 Then
                 Which_Para = 4
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 5 Then
                 Which_Para = 5
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 6 Then
                 Which_Para = 6
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 7 Then
                 Which_Para = 7
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 8 Then
                 Which_Para = 8
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 9 Then
                 Which_Para = 9
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 10 Then
                 Which_Para = 10
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 11 Then
                 Which_Para = 11
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             ElseIf MainModule.lesson_no = 12 Then
                 Which_Para = 12
-                WordTrisGameForm.MdiParent = MainMDIForm
-                WordTrisGameForm.Show()
+                WordTrisGameInstructionsForm.MdiParent = MainMDIForm
+                WordTrisGameInstructionsForm.Show()
             End If
         Else
             LicenceForm.ShowDialog()
@@ -746,34 +759,44 @@ Public Class MenuForm
                 FreeMindTypingForm.Show()
             ElseIf MainModule.lesson_no = 3 Then
                 Which_Para = 3
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 4 Then
                 Which_Para = 4
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 5 Then
                 Which_Para = 5
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 6 Then
                 Which_Para = 6
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 7 Then
                 Which_Para = 7
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 8 Then
                 Which_Para = 8
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 9 Then
                 Which_Para = 9
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 10 Then
                 Which_Para = 10
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 11 Then
                 Which_Para = 11
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 12 Then
                 Which_Para = 12
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             End If
         Else
             LicenceForm.ShowDialog()
@@ -792,10 +815,12 @@ Public Class MenuForm
 
             If MainModule.lesson_no = 1 Then
                 Which_Para = 1
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 2 Then
                 Which_Para = 2
-                ParagraphDrillForm.Show()
+                ParagraphDrillInstructionForm.MdiParent = MainMDIForm
+                ParagraphDrillInstructionForm.Show()
             ElseIf MainModule.lesson_no = 3 Then
                 Which_Para = 3
                 TextDrillForm.Show()

@@ -403,8 +403,8 @@ Partial Public Class TempExtensionRowForm
 
         ElseIf KeyAscii = 43 Then
 
-            ' Four codes light BtnMinus: 43 '+', 45 '-', 61 '=' and 95 '_'.
-            BtnMinus.BackgroundImage = ImageCollectionForm1.BtnMinusB.BackgroundImage
+            ' 43 '+' and 61 '=' light BtnPlus; 45 '-' and 95 '_' light BtnMinus.
+            BtnPlus.BackgroundImage = ImageCollectionForm1.BtnPlusB.BackgroundImage
             BtnTemp.Focus()
 
         ElseIf KeyAscii = 44 Then
@@ -448,7 +448,7 @@ Partial Public Class TempExtensionRowForm
 
         ElseIf KeyAscii = 61 Then
 
-            BtnMinus.BackgroundImage = ImageCollectionForm1.BtnMinusB.BackgroundImage
+            BtnPlus.BackgroundImage = ImageCollectionForm1.BtnPlusB.BackgroundImage
             BtnTemp.Focus()
 
         ElseIf KeyAscii = 62 Then

@@ -74,4 +74,52 @@ Public Module Ui
         WaitFor(Function() False, ms)
     End Sub
 
+    Private ReadOnly wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+
+    Private Sub Send(ByVal target As Control, ByVal msg As Integer, ByVal code As Integer)
+        wndProc.Invoke(target, New Object() {Message.Create(target.Handle, msg, New IntPtr(code), IntPtr.Zero)})
+    End Sub
+
+    ''' <summary>Types text into target as the keyboard does, one character message each.</summary>
+    Public Sub Type(ByVal target As Control, ByVal text As String)
+        For Each character As Char In text
+            Send(target, &H102, AscW(character))
+        Next
+    End Sub
+
+    ''' <summary>Presses a key that types no character (arrows, Enter, Tab, Backspace).</summary>
+    Public Sub Press(ByVal target As Control, ByVal key As Keys)
+        Send(target, &H100, key)
+    End Sub
+
+    ''' <summary>
+    ''' Runs trigger; each modal form that opens meanwhile is handed to answer, posted to the UI
+    ''' thread, so an answer may itself open another modal form.
+    ''' </summary>
+    Public Sub Answering(ByVal trigger As Action, ByVal answer As Action(Of Form))
+        Dim seen As New HashSet(Of Form)()
+        Using timer As New System.Windows.Forms.Timer() With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If open.Modal AndAlso open.Visible AndAlso seen.Add(open) Then
+                                               Dim shown As Form = open
+                                               open.BeginInvoke(Sub() answer(shown))
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            trigger()
+        End Using
+    End Sub
+
+    ''' <summary>Runs trigger, answers each message box with its first button; returns their texts.</summary>
+    Public Function MessagesOf(ByVal trigger As Action) As List(Of String)
+        Dim texts As New List(Of String)()
+        Answering(trigger, Sub(box)
+                               texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                               box.Controls.OfType(Of Button)().OrderBy(Function(b) b.Left).First().PerformClick()
+                           End Sub)
+        Return texts
+    End Function
+
 End Module
