@@ -51,9 +51,13 @@ Namespace AxRichTextLib
             End Set
         End Property
 
+        ''' <summary>
+        ''' Read from the selected text: Mono's SelectionLength counts one too many when the selection
+        ''' runs from the start across a wrapped line.
+        ''' </summary>
         Public Property SelLength As Integer
             Get
-                Return SelectionLength
+                Return SelectedText.Length
             End Get
             Set(ByVal value As Integer)
                 [Select](SelectionStart, Math.Max(0, Math.Min(value, TextLength - SelectionStart)))
@@ -83,7 +87,7 @@ Namespace AxRichTextLib
             Set(ByVal value As Boolean)
                 If value Then
                     protectedStart = SelectionStart
-                    protectedEnd = SelectionStart + SelectionLength
+                    protectedEnd = SelectionStart + SelLength
                 Else
                     protectedEnd = protectedStart
                 End If
@@ -110,14 +114,35 @@ Namespace AxRichTextLib
 
         Private Function ChangesProtectedText(ByVal deleteBefore As Boolean, ByVal deleteAfter As Boolean) As Boolean
             Dim first As Integer = SelectionStart
-            Dim last As Integer = SelectionStart + SelectionLength
-            If SelectionLength = 0 Then
+            Dim last As Integer = SelectionStart + SelLength
+            If first = last Then
                 If deleteBefore Then first -= 1
                 If deleteAfter Then last += 1
             End If
             If first < last Then Return first < protectedEnd AndAlso last > protectedStart
             Return first > protectedStart AndAlso first < protectedEnd
         End Function
+
+        ' The formatting that a recreated handle would lose (Mono's RichTextBox keeps only the text
+        ' when a form changes its MdiParent after it has loaded).
+        Private keptRtf As String
+
+        Protected Overrides Sub OnHandleDestroyed(ByVal e As EventArgs)
+            If RecreatingHandle AndAlso TextLength > 0 Then
+                ' Mono ends what it writes with a paragraph mark that reads back as a new line.
+                keptRtf = Rtf
+                keptRtf = keptRtf.Remove(keptRtf.LastIndexOf("\par"), 4)
+            End If
+            MyBase.OnHandleDestroyed(e)
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If keptRtf IsNot Nothing Then
+                Rtf = keptRtf
+                keptRtf = Nothing
+            End If
+        End Sub
 
         Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
             Select Case keyData And Keys.KeyCode

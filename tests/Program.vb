@@ -24,7 +24,7 @@ Public Module Program
     ''' <summary>Closes every screen and the main window, then opens the main window anew.</summary>
     Public Sub Start()
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            open.Close()
+            If Not open.IsDisposed Then open.Close()
         Next
         Pump(50)
         Which_Para = 1

@@ -1,0 +1,122 @@
+Imports System.IO
+
+<Collection("Program")>
+Public Class DrillTests
+
+    Private Shared Function ColorAt(ByVal box As RichTextBox, ByVal start As Integer) As Integer
+        box.Select(start, 1)
+        Return box.SelectionColor.ToArgb()
+    End Function
+
+    ''' <summary>Types each word of passage and a space; the word at index wrong is typed as "x".</summary>
+    Private Shared Sub TypePassage(ByVal box As Control, ByVal passage As String, ByVal wrong As Integer)
+        Dim words() As String = passage.Split(" "c)
+        For i As Integer = 0 To words.Length - 1
+            Type(box, If(i = wrong, "x", words(i)) & " ")
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub WordDrillJudgesWordsOnSpaceAndEndsWithTheResults()
+        Run(Sub()
+                OpenLesson(1)
+                Forms.MenuForm.MenuButton4.PerformClick()
+                Dim drill = Forms.WordDrillForm
+                Pump(1100)
+                Dim passage As String = drill.RTBoxExerciseText.Text
+                Assert.StartsWith("as as as all", passage)
+                Assert.Equal(Color.Blue.ToArgb(), ColorAt(drill.RTBoxExerciseText, 0))
+
+                TypePassage(drill.RTBoxExerciseType, passage, 1)
+
+                Assert.True(drill.IsDisposed)
+                Assert.True(Forms.ResultForm.Visible)
+                Dim words As Integer = passage.Split(" "c).Length
+                Console.WriteLine(GrossSpeed & "|" & NetSpeed & "|" & Accuracy & "|" & TimeUsedInMinutes & "|" & TimeUsed & "|" & words)
+                Assert.Equal(words & " wpm", GrossSpeed)
+                Assert.Equal(words - 1 & " wpm", NetSpeed)
+                Assert.Equal(Int((words - 1) / words * 100) & " %", Accuracy)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WordDrillMarksTheWrongTypedWordRedAndTheNextWordBlue()
+        Run(Sub()
+                OpenLesson(1)
+                Forms.MenuForm.MenuButton4.PerformClick()
+                Dim drill = Forms.WordDrillForm
+                Type(drill.RTBoxExerciseType, "as xy ")
+                Assert.Equal(Color.Red.ToArgb(), ColorAt(drill.RTBoxExerciseType, 3))
+                Assert.NotEqual(Color.Red.ToArgb(), ColorAt(drill.RTBoxExerciseType, 0))
+                Assert.Equal(Color.FromArgb(200, 200, 200).ToArgb(), ColorAt(drill.RTBoxExerciseText, 3))
+                Assert.Equal(Color.Blue.ToArgb(), ColorAt(drill.RTBoxExerciseText, 6))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TextDrillKeepsJudgedWordsAndCountsThemOnNext()
+        Run(Sub()
+                ' Lesson 3 is locked in demo mode, so the screen is opened as the menu opens it.
+                Start()
+                SignIn("Tester")
+                Which_Para = 3
+                Forms.TextDrillForm.Show()
+                Dim drill = Forms.TextDrillForm
+                Pump(1100)
+                Assert.StartsWith("auld eddie fulfills", drill.RTBoxExerciseText.Text)
+
+                Type(drill.RTBoxExerciseType, "auld eddie xx ")
+                ' Judged words are protected: Backspace takes only the space typed after them.
+                Type(drill.RTBoxExerciseType, ChrW(8) & ChrW(8))
+                Press(drill.RTBoxExerciseType, Keys.Back)
+                Assert.Equal("auld eddie xx", drill.RTBoxExerciseType.Text)
+
+                drill.BtnNext.PerformClick()
+                Assert.Equal("3 wpm", GrossSpeed)
+                Assert.Equal("2 wpm", NetSpeed)
+                Assert.Equal("66 %", Accuracy)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EscapeInADrillReturnsToTheMenu()
+        Run(Sub()
+                OpenLesson(2)
+                Forms.MenuForm.MenuButton4.PerformClick()
+                Dim drill = Forms.WordDrillForm
+                GrossSpeed = "none"
+                Type(drill.RTBoxExerciseType, ChrW(27))
+                Assert.True(drill.IsDisposed)
+                Assert.True(Forms.MenuForm.Visible)
+                Assert.Equal("none", GrossSpeed)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FreeTypingSavesTheTextThroughSaveAs()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".rtf")
+        Try
+            Run(Sub()
+                    OpenLesson(1)
+                    Forms.MenuForm.MenuButton8.PerformClick()
+                    Dim free = Forms.FreeMindTypingForm
+                    Pump(1100)
+                    Type(free.RTBoxExerciseType, "hello typed world")
+                    Answering(Sub() free.BtnSaveAs.PerformClick(),
+                              Sub(dialog)
+                                  dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = path
+                                  dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                              End Sub)
+                    free.BtnNext.PerformClick()
+                    Assert.Equal("3 wpm", GrossSpeed)
+                    Assert.Equal("100 %", Accuracy)
+                End Sub)
+            Dim saved As String = File.ReadAllText(path)
+            Assert.StartsWith("{\rtf", saved)
+            Assert.Contains("hello typed world", saved)
+        Finally
+            File.Delete(path)
+        End Try
+    End Sub
+
+End Class
