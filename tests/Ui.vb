@@ -112,12 +112,20 @@ Public Module Ui
         End Using
     End Sub
 
-    ''' <summary>Runs trigger, answers each message box with its first button; returns their texts.</summary>
-    Public Function MessagesOf(ByVal trigger As Action) As List(Of String)
+    ''' <summary>
+    ''' Runs trigger and answers each message box it shows with the next of answers, or with the
+    ''' box's first button when none is left; returns the texts of the boxes.
+    ''' </summary>
+    Public Function MessagesOf(ByVal trigger As Action, ByVal ParamArray answers() As String) As List(Of String)
         Dim texts As New List(Of String)()
         Answering(trigger, Sub(box)
                                texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                               box.Controls.OfType(Of Button)().OrderBy(Function(b) b.Left).First().PerformClick()
+                               Dim buttons = box.Controls.OfType(Of Button)().OrderBy(Function(b) b.Left)
+                               If texts.Count <= answers.Length Then
+                                   buttons.First(Function(b) b.Text.Replace("&", "") = answers(texts.Count - 1)).PerformClick()
+                               Else
+                                   buttons.First().PerformClick()
+                               End If
                            End Sub)
         Return texts
     End Function
