@@ -1,0 +1,98 @@
+<Collection("Program")>
+Public Class GameAndScreenTests
+
+    <Fact>
+    Public Sub BubblesGameScoresTypedBubblesAndEndsAfterSixMisses()
+        Run(Sub()
+                OpenLesson(1)
+                Forms.MenuForm.MenuButton5.PerformClick()
+                Assert.True(Forms.BubblesGameInstructionsForm.Visible)
+                Forms.BubblesGameInstructionsForm.BtnNext.PerformClick()
+                Dim game = Forms.BubblesGameForm
+                Assert.True(game.Visible)
+                Dim bubbles = {game.Bubble1, game.Bubble2, game.Bubble3, game.Bubble4, game.Bubble5, game.Bubble6}
+                Assert.True(WaitFor(Function() bubbles.Count(Function(b) b.Visible) >= 2))
+                Assert.All(bubbles.Where(Function(b) b.Visible), Sub(b) Assert.Contains(b.Text, "asdfjkl;"))
+
+                Dim typed As Label = bubbles.First(Function(b) b.Visible)
+                Type(game.BtnEventHandler, typed.Text)
+                Assert.Equal("10", game.lblScore.Text)
+                Assert.False(typed.Visible)
+
+                game.Timer1.Interval = 10
+                Assert.True(WaitFor(Function() game.GameOverPicture.Visible, 30000))
+                Assert.False(game.Timer1.Enabled)
+                Assert.Same(Forms.ImageCollectionForm3.picMissed6.Image, game.picMissed.Image)
+                Type(game.BtnEventHandler, "asdfjkl;")
+                Assert.Equal("10", game.lblScore.Text)
+
+                game.BtnNext.PerformClick()
+                Assert.True(Forms.MenuForm.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CloudsInstructionsLeadToTheCloudsGameWhereTypingTheSelectedWordScores()
+        Run(Sub()
+                OpenLesson(1)
+                Forms.MenuForm.MenuButton6.PerformClick()
+                Dim instructions = Forms.CloudsGameInstructionsForm
+                Assert.True(instructions.Visible)
+                Assert.Same(Forms.MainMDIForm, instructions.MdiParent)
+                instructions.BtnNext.PerformClick()
+                Dim game = Forms.CloudsGameForm
+                Assert.True(game.Visible)
+                Assert.True(instructions.IsDisposed)
+                Assert.Equal("dg", game.CloudText1.Text)
+                Assert.True(WaitFor(Function() game.CloudText1.Visible))
+                Type(game.WriteBox1, "dg")
+                Assert.Equal("10", game.LblScore.Text)
+                Assert.Equal("", game.CloudText1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WordTrisAndParagraphDrillOpenFromTheirInstructionScreens()
+        Run(Sub()
+                OpenLesson(1)
+                Forms.MenuForm.MenuButton7.PerformClick()
+                Assert.True(Forms.WordTrisGameInstructionsForm.Visible)
+                Forms.WordTrisGameInstructionsForm.BtnNext.PerformClick()
+                Assert.True(Forms.WordTrisGameForm.Visible)
+                Assert.Equal("dallas", Forms.WordTrisGameForm.LblType.Text)
+                Forms.WordTrisGameForm.BtnCancel.PerformClick()
+
+                Forms.MenuForm.MenuButton9.PerformClick()
+                Assert.Equal(9, Which_Button)
+                Assert.True(Forms.ParagraphDrillInstructionForm.Visible)
+                Forms.ParagraphDrillInstructionForm.BtnOK.PerformClick()
+                Dim drill = Forms.ParagraphDrillForm
+                Assert.True(drill.Visible)
+                Assert.StartsWith("add ads dad", drill.RTBoxExerciseText.Text)
+
+                Pump(1100)
+                For Each word As String In drill.RTBoxExerciseText.Text.Split(" "c)
+                    Type(drill.RTBoxExerciseType, word & " ")
+                Next
+                Assert.True(Forms.ResultForm.Visible)
+                Assert.Equal("100 %", Accuracy)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CompletedOnLessonTwelveCongratulatesTheLearner()
+        Run(Sub()
+                OpenLesson(12)
+                Forms.MenuForm.MenuButton10.PerformClick()
+                Dim completed = Forms.CourseCompletedForm
+                Assert.True(completed.Visible)
+                Assert.Same(Forms.MainMDIForm, completed.MdiParent)
+                Assert.Contains("Tester", completed.LblMessage.Text)
+                Assert.Contains(ProductNameAndVersion, completed.LblMessage.Text)
+                completed.BtnOK.PerformClick()
+                Assert.True(completed.IsDisposed)
+                Assert.True(Forms.MenuForm.Visible)
+            End Sub)
+    End Sub
+
+End Class
