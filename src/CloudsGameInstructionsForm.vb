@@ -1,15 +1,9 @@
 Public Class CloudsGameInstructionsForm
 
-    Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        MenuForm.MdiParent = MainMDIForm
-        MenuForm.Show()
-        Me.Close()
-    End Sub
-
     ''' <summary>
-    ''' Escape also reaches here, since this is the form's CancelButton.
+    ''' Close and Cancel (also Escape, since Cancel is the form's CancelButton) return to the menu.
     ''' </summary>
-    Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
+    Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click, BtnCancel.Click
         MenuForm.MdiParent = MainMDIForm
         MenuForm.Show()
         Me.Close()

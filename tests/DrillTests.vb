@@ -8,26 +8,18 @@ Public Class DrillTests
         Return box.SelectionColor.ToArgb()
     End Function
 
-    ''' <summary>Types each word of passage and a space; the word at index wrong is typed as "x".</summary>
-    Private Shared Sub TypePassage(ByVal box As Control, ByVal passage As String, ByVal wrong As Integer)
-        Dim words() As String = passage.Split(" "c)
-        For i As Integer = 0 To words.Length - 1
-            Type(box, If(i = wrong, "x", words(i)) & " ")
-        Next
-    End Sub
-
     <Fact>
     Public Sub WordDrillJudgesWordsOnSpaceAndEndsWithTheResults()
         Run(Sub()
                 OpenLesson(1)
                 Forms.MenuForm.MenuButton4.PerformClick()
                 Dim drill = Forms.WordDrillForm
-                Pump(1100)
+                WaitForTheClock()
                 Dim passage As String = drill.RTBoxExerciseText.Text
                 Assert.StartsWith("as as as all", passage)
                 Assert.Equal(Color.Blue.ToArgb(), ColorAt(drill.RTBoxExerciseText, 0))
 
-                TypePassage(drill.RTBoxExerciseType, passage, 1)
+                TypeWords(drill.RTBoxExerciseType, passage, 1)
 
                 Assert.True(drill.IsDisposed)
                 Assert.True(Forms.ResultForm.Visible)
@@ -62,7 +54,7 @@ Public Class DrillTests
                 Which_Para = 3
                 Forms.TextDrillForm.Show()
                 Dim drill = Forms.TextDrillForm
-                Pump(1100)
+                WaitForTheClock()
                 Assert.StartsWith("auld eddie fulfills", drill.RTBoxExerciseText.Text)
 
                 Type(drill.RTBoxExerciseType, "auld eddie xx ")
@@ -100,7 +92,7 @@ Public Class DrillTests
                     OpenLesson(1)
                     Forms.MenuForm.MenuButton8.PerformClick()
                     Dim free = Forms.FreeMindTypingForm
-                    Pump(1100)
+                    WaitForTheClock()
                     Type(free.RTBoxExerciseType, "hello typed world")
                     Answering(Sub() free.BtnSaveAs.PerformClick(),
                               Sub(dialog)

@@ -70,10 +70,8 @@ Public Class GameAndScreenTests
                 Assert.True(drill.Visible)
                 Assert.StartsWith("add ads dad", drill.RTBoxExerciseText.Text)
 
-                Pump(1100)
-                For Each word As String In drill.RTBoxExerciseText.Text.Split(" "c)
-                    Type(drill.RTBoxExerciseType, word & " ")
-                Next
+                WaitForTheClock()
+                TypeWords(drill.RTBoxExerciseType, drill.RTBoxExerciseText.Text, -1)
                 Assert.True(Forms.ResultForm.Visible)
                 Assert.Equal("100 %", Accuracy)
             End Sub)

@@ -40,7 +40,7 @@ Public Class KeyDrillTests
                 OpenLesson(2)
                 Forms.MenuForm.MenuButton3.PerformClick()
                 Dim drill = Forms.ExtensionRowForm
-                Pump(1100)
+                WaitForTheClock()
                 Dim drillText As String = drill.RTBoxExerciseText.Text
                 Assert.StartsWith("all lads sell", drillText)
                 Type(drill.BtnTemp, "q" & drillText)

@@ -48,6 +48,20 @@ Public Module Program
         ClickLink(CType(Forms.MenuForm.Controls("LessonLinkLabel" & lesson), LinkLabel))
     End Sub
 
+    ''' <summary>Types each word of passage and a space; the word at index wrong (if any) is typed as "x".</summary>
+    Public Sub TypeWords(ByVal box As Control, ByVal passage As String, ByVal wrong As Integer)
+        Dim words() As String = passage.Split(" "c)
+        For i As Integer = 0 To words.Length - 1
+            Type(box, If(i = wrong, "x", words(i)) & " ")
+        Next
+    End Sub
+
+    ''' <summary>Waits for an exercise's clock to tick once, so the time used is known.</summary>
+    Public Sub WaitForTheClock()
+        TimeUsed = ""
+        Assert.True(WaitFor(Function() TimeUsed <> ""))
+    End Sub
+
     Public Sub ClickLink(ByVal link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
