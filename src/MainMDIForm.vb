@@ -2,6 +2,8 @@ Public Class MainMDIForm
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = ProductNameAndVersion
+        ' Mono does not maximise a window with a fixed border, so the window covers the screen itself.
+        Me.Bounds = Screen.PrimaryScreen.WorkingArea
 
         ' The welcome screen must be an MDI child before Show so it opens inside this window; it
         ' is centred after it is shown.

@@ -6,6 +6,7 @@ Public Class StartAndMenuTests
         Run(Sub()
                 Start()
                 Assert.Equal(ProductNameAndVersion, Forms.MainMDIForm.Text)
+                Assert.Equal(Screen.PrimaryScreen.WorkingArea, Forms.MainMDIForm.Bounds)
                 Assert.True(Forms.MainMDIForm.IsMdiContainer)
                 Assert.Same(Forms.MainMDIForm, Forms.WelcomeForm.MdiParent)
                 Assert.True(Forms.WelcomeForm.Visible)
