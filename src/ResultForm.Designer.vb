@@ -321,6 +321,7 @@ Partial Class ResultForm
         Me.Controls.Add(Me.BtnCancel)
         Me.Controls.Add(Me.BtnClose)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.KeyPreview = True
         Me.Name = "ResultForm"
         Me.Text = "JalvoNor"
         CType(Me.PicTimeUsed, System.ComponentModel.ISupportInitialize).EndInit()

@@ -16,6 +16,18 @@ Public Class ResultForm
         PlaceTheFormInCenter(MainMDIForm, Me)
 
     End Sub
+    ' Under Mono a focused button is clicked by a Space key-up even when that Space went down
+    ' elsewhere, such as the drill's last Space; only a Space pressed on this screen may press OK.
+    Private spaceWentDownHere As Boolean
+
+    Private Sub ResultForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Space Then spaceWentDownHere = True
+    End Sub
+
+    Private Sub ResultForm_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        e.Handled = e.KeyCode = Keys.Space And Not spaceWentDownHere
+    End Sub
+
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         ' Shown first because Focus has no effect on a hidden control.
         MenuForm.MdiParent = MainMDIForm
