@@ -10,7 +10,7 @@ Public Class CloudsGameInstructionsForm
     End Sub
 
     Private Sub BtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNext.Click
-        ' The game attaches itself to the main window when it is activated.
+        CloudsGameForm.MdiParent = MainMDIForm
         CloudsGameForm.Show()
         Me.Close()
     End Sub

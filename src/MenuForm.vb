@@ -401,6 +401,7 @@ Public Class MenuForm
         ' Lesson links and Previous/Next are not gated, so the titles of every lesson can still be
         ' browsed.
         If MainModule.IsRegisteredProduct = True Or (lesson_no <= 2) Then ' For Basic Row Forms
+            BasicRowForm.MdiParent = MainMDIForm
 
             If MainModule.lesson_no = 1 Then
                 ' Which_Para always gets the lesson number, and it is assigned before Show so it
@@ -456,6 +457,7 @@ Public Class MenuForm
         Which_Button = 3
 
         If MainModule.IsRegisteredProduct = True Or (lesson_no <= 2) Then ' For Extension Row Forms
+            ExtensionRowForm.MdiParent = MainMDIForm
 
             If MainModule.lesson_no = 1 Then
                 Which_Para = 1
@@ -506,6 +508,7 @@ Public Class MenuForm
         Which_Button = 4
 
         If MainModule.IsRegisteredProduct = True Or (lesson_no <= 2) Then ' For Word Drill Forms
+            WordDrillForm.MdiParent = MainMDIForm
 
             If MainModule.lesson_no = 1 Then
                 Which_Para = 1
@@ -812,6 +815,7 @@ Public Class MenuForm
         ' Lessons 1 and 2 open the Paragraph Drill here; lessons 3 to 12 open the Text Drill. This
         ' matches the titles set for button 9.
         If MainModule.IsRegisteredProduct = True Or (lesson_no <= 2) Then ' For Paragraph Drill Forms
+            If lesson_no > 2 Then TextDrillForm.MdiParent = MainMDIForm
 
             If MainModule.lesson_no = 1 Then
                 Which_Para = 1

@@ -22,6 +22,7 @@ Public Class ParagraphDrillInstructionForm
     End Sub
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
+        ParagraphDrillForm.MdiParent = MainMDIForm
         ParagraphDrillForm.Show()
         Me.Close()
 

@@ -123,27 +123,6 @@ Namespace AxRichTextLib
             Return first > protectedStart AndAlso first < protectedEnd
         End Function
 
-        ' The formatting that a recreated handle would lose (Mono's RichTextBox keeps only the text
-        ' when a form changes its MdiParent after it has loaded).
-        Private keptRtf As String
-
-        Protected Overrides Sub OnHandleDestroyed(ByVal e As EventArgs)
-            If RecreatingHandle AndAlso TextLength > 0 Then
-                ' Mono ends what it writes with a paragraph mark that reads back as a new line.
-                keptRtf = Rtf
-                keptRtf = keptRtf.Remove(keptRtf.LastIndexOf("\par"), 4)
-            End If
-            MyBase.OnHandleDestroyed(e)
-        End Sub
-
-        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            If keptRtf IsNot Nothing Then
-                Rtf = keptRtf
-                keptRtf = Nothing
-            End If
-        End Sub
-
         Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
             Select Case keyData And Keys.KeyCode
                 Case Keys.Enter, Keys.Tab, Keys.Up, Keys.Down, Keys.Left, Keys.Right

@@ -19,7 +19,7 @@ Public Class DrillTests
                 Assert.StartsWith("as as as all", passage)
                 Assert.Equal(Color.Blue.ToArgb(), ColorAt(drill.RTBoxExerciseText, 0))
 
-                TypeWords(drill.RTBoxExerciseType, passage, 1)
+                TypeWords(passage, 1)
 
                 Assert.True(drill.IsDisposed)
                 Assert.True(Forms.ResultForm.Visible)
@@ -37,7 +37,7 @@ Public Class DrillTests
                 OpenLesson(1)
                 Forms.MenuForm.MenuButton4.PerformClick()
                 Dim drill = Forms.WordDrillForm
-                Type(drill.RTBoxExerciseType, "as xy ")
+                Type("as xy ")
                 Assert.Equal(Color.Red.ToArgb(), ColorAt(drill.RTBoxExerciseType, 3))
                 Assert.NotEqual(Color.Red.ToArgb(), ColorAt(drill.RTBoxExerciseType, 0))
                 Assert.Equal(Color.FromArgb(200, 200, 200).ToArgb(), ColorAt(drill.RTBoxExerciseText, 3))
@@ -52,15 +52,15 @@ Public Class DrillTests
                 Start()
                 SignIn("Tester")
                 Which_Para = 3
+                Forms.TextDrillForm.MdiParent = Forms.MainMDIForm
                 Forms.TextDrillForm.Show()
                 Dim drill = Forms.TextDrillForm
                 WaitForTheClock()
                 Assert.StartsWith("auld eddie fulfills", drill.RTBoxExerciseText.Text)
 
-                Type(drill.RTBoxExerciseType, "auld eddie xx ")
+                Type("auld eddie xx ")
                 ' Judged words are protected: Backspace takes only the space typed after them.
-                Type(drill.RTBoxExerciseType, ChrW(8) & ChrW(8))
-                Press(drill.RTBoxExerciseType, Keys.Back)
+                Type(ChrW(8) & ChrW(8))
                 Assert.Equal("auld eddie xx", drill.RTBoxExerciseType.Text)
 
                 drill.BtnNext.PerformClick()
@@ -77,7 +77,7 @@ Public Class DrillTests
                 Forms.MenuForm.MenuButton4.PerformClick()
                 Dim drill = Forms.WordDrillForm
                 GrossSpeed = "none"
-                Type(drill.RTBoxExerciseType, ChrW(27))
+                Type(ChrW(27))
                 Assert.True(drill.IsDisposed)
                 Assert.True(Forms.MenuForm.Visible)
                 Assert.Equal("none", GrossSpeed)
@@ -93,7 +93,7 @@ Public Class DrillTests
                     Forms.MenuForm.MenuButton8.PerformClick()
                     Dim free = Forms.FreeMindTypingForm
                     WaitForTheClock()
-                    Type(free.RTBoxExerciseType, "hello typed world")
+                    Type("hello typed world")
                     Answering(Sub() free.BtnSaveAs.PerformClick(),
                               Sub(dialog)
                                   dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = path

@@ -15,7 +15,7 @@ Public Class GameAndScreenTests
                 Assert.All(bubbles.Where(Function(b) b.Visible), Sub(b) Assert.Contains(b.Text, "asdfjkl;"))
 
                 Dim typed As Label = bubbles.First(Function(b) b.Visible)
-                Type(game.BtnEventHandler, typed.Text)
+                Type(typed.Text)
                 Assert.Equal("10", game.lblScore.Text)
                 Assert.False(typed.Visible)
 
@@ -23,7 +23,7 @@ Public Class GameAndScreenTests
                 Assert.True(WaitFor(Function() game.GameOverPicture.Visible, 30000))
                 Assert.False(game.Timer1.Enabled)
                 Assert.Same(Forms.ImageCollectionForm3.picMissed6.Image, game.picMissed.Image)
-                Type(game.BtnEventHandler, "asdfjkl;")
+                Type("asdfjkl;")
                 Assert.Equal("10", game.lblScore.Text)
 
                 game.BtnNext.PerformClick()
@@ -45,9 +45,10 @@ Public Class GameAndScreenTests
                 Assert.True(instructions.IsDisposed)
                 Assert.Equal("dg", game.CloudText1.Text)
                 Assert.True(WaitFor(Function() game.CloudText1.Visible))
-                Type(game.WriteBox1, "dg")
+                Type("dg")
                 Assert.Equal("10", game.LblScore.Text)
                 Assert.Equal("", game.CloudText1.Text)
+
             End Sub)
     End Sub
 
@@ -71,7 +72,7 @@ Public Class GameAndScreenTests
                 Assert.StartsWith("add ads dad", drill.RTBoxExerciseText.Text)
 
                 WaitForTheClock()
-                TypeWords(drill.RTBoxExerciseType, drill.RTBoxExerciseText.Text, -1)
+                TypeWords(drill.RTBoxExerciseText.Text, -1)
                 Assert.True(Forms.ResultForm.Visible)
                 Assert.Equal("100 %", Accuracy)
             End Sub)

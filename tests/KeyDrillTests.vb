@@ -12,17 +12,17 @@ Public Class KeyDrillTests
                 Assert.StartsWith("asdf jkl;", drillText)
                 Assert.Same(keys.BtnAB.BackgroundImage, drill.BtnA.BackgroundImage)
 
-                Type(drill.BtnTemp, "a")
+                Type("a")
                 Assert.Equal(drillText.Substring(1), drill.RTBoxExerciseText.Text)
                 Assert.Same(keys.BtnSB.BackgroundImage, drill.BtnS.BackgroundImage)
                 Assert.Same(keys.BtnA.BackgroundImage, drill.BtnA.BackgroundImage)
 
-                Type(drill.BtnTemp, "x")
+                Type("x")
                 Assert.Equal(drillText.Substring(1), drill.RTBoxExerciseText.Text)
                 Assert.Same(Forms.ImageCollectionForm2.BtnXR.BackgroundImage, drill.BtnX.BackgroundImage)
                 Assert.Same(keys.BtnSB.BackgroundImage, drill.BtnS.BackgroundImage)
 
-                Type(drill.BtnTemp, drillText.Substring(1))
+                Type(drillText.Substring(1))
                 Assert.True(drill.IsDisposed)
                 Assert.True(Forms.ResultForm.Visible)
                 Assert.Equal("99 %", Accuracy)
@@ -43,7 +43,7 @@ Public Class KeyDrillTests
                 WaitForTheClock()
                 Dim drillText As String = drill.RTBoxExerciseText.Text
                 Assert.StartsWith("all lads sell", drillText)
-                Type(drill.BtnTemp, "q" & drillText)
+                Type("q" & drillText)
 
                 Dim result = Forms.ResultForm
                 Assert.True(result.Visible)

@@ -49,10 +49,10 @@ Public Module Program
     End Sub
 
     ''' <summary>Types each word of passage and a space; the word at index wrong (if any) is typed as "x".</summary>
-    Public Sub TypeWords(ByVal box As Control, ByVal passage As String, ByVal wrong As Integer)
+    Public Sub TypeWords(ByVal passage As String, ByVal wrong As Integer)
         Dim words() As String = passage.Split(" "c)
         For i As Integer = 0 To words.Length - 1
-            Type(box, If(i = wrong, "x", words(i)) & " ")
+            Type(If(i = wrong, "x", words(i)) & " ")
         Next
     End Sub
 

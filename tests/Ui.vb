@@ -75,21 +75,40 @@ Public Module Ui
     End Sub
 
     Private ReadOnly wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private ReadOnly getFocus As MethodInfo = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetFocus", BindingFlags.NonPublic Or BindingFlags.Static)
 
-    Private Sub Send(ByVal target As Control, ByVal msg As Integer, ByVal code As Integer)
-        wndProc.Invoke(target, New Object() {Message.Create(target.Handle, msg, New IntPtr(code), IntPtr.Zero)})
+    ''' <summary>
+    ''' Hands a key message to the window that has the keyboard focus now, as the message loop
+    ''' does with a key from the keyboard; with no focused window the key goes nowhere.
+    ''' </summary>
+    Private Sub SendToFocus(ByVal msg As Integer, ByVal code As Integer)
+        Dim focused As Control = Control.FromHandle(CType(getFocus.Invoke(Nothing, Nothing), IntPtr))
+        If focused Is Nothing Then Return
+        Dim message As Message = Message.Create(focused.Handle, msg, New IntPtr(code), IntPtr.Zero)
+        If focused.PreProcessControlMessage(message) <> PreProcessControlState.MessageProcessed Then
+            wndProc.Invoke(focused, New Object() {message})
+        End If
     End Sub
 
-    ''' <summary>Types text into target as the keyboard does, one character message each.</summary>
-    Public Sub Type(ByVal target As Control, ByVal text As String)
+    ''' <summary>The key that types character, unshifted; Back, Enter and Escape have their own codes.</summary>
+    Private Function KeyOf(ByVal character As Char) As Integer
+        Dim punctuation As Integer = ";=,-./`".IndexOf(character)
+        If punctuation >= 0 Then Return &HBA + punctuation
+        punctuation = "[\]'".IndexOf(character)
+        If punctuation >= 0 Then Return &HDB + punctuation
+        Return AscW(Char.ToUpperInvariant(character))
+    End Function
+
+    ''' <summary>
+    ''' Types text as the keyboard does: for each character a key down, the character and a key
+    ''' up, each to whatever has the keyboard focus at that moment.
+    ''' </summary>
+    Public Sub Type(ByVal text As String)
         For Each character As Char In text
-            Send(target, &H102, AscW(character))
+            SendToFocus(&H100, KeyOf(character))
+            SendToFocus(&H102, AscW(character))
+            SendToFocus(&H101, KeyOf(character))
         Next
-    End Sub
-
-    ''' <summary>Presses a key that types no character (arrows, Enter, Tab, Backspace).</summary>
-    Public Sub Press(ByVal target As Control, ByVal key As Keys)
-        Send(target, &H100, key)
     End Sub
 
     ''' <summary>
