@@ -1628,7 +1628,8 @@ Public Class CloudsGameForm
                         ' and, since it still holds the selection, the selection moves to the
                         ' following cloud. Its text is already empty, so that exit counts no miss.
                         Me.left1 = 20
-                        Me.which_char = 1
+                        ' 0, so that the increment below matches the next word from its first letter.
+                        Me.which_char = 0
                         Me.CloudText1.Text = ""
                         ' The score lives only in the label text, and Val reads it back as a
                         ' number (text that isn't numeric reads as 0). For example, "35" plus 10
@@ -1652,7 +1653,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText2.Text) Then
                         Me.left2 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText2.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 15
                     End If
@@ -1672,7 +1673,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText3.Text) Then
                         Me.left3 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText3.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 17
                     End If
@@ -1692,7 +1693,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText4.Text) Then
                         Me.left4 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText4.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 20
                     End If
@@ -1712,7 +1713,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText5.Text) Then
                         Me.left5 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText5.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 20
                     End If
@@ -1732,7 +1733,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText6.Text) Then
                         Me.left6 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText6.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 20
                     End If
@@ -1752,7 +1753,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText7.Text) Then
                         Me.left7 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText7.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 25
                     End If
@@ -1772,7 +1773,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText8.Text) Then
                         Me.left8 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText8.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 25
                     End If
@@ -1792,7 +1793,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText9.Text) Then
                         Me.left9 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText9.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 32
                     End If
@@ -1812,7 +1813,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText10.Text) Then
                         Me.left10 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText10.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 32
                     End If
@@ -1832,7 +1833,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText11.Text) Then
                         Me.left11 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText11.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 35
                     End If
@@ -1852,7 +1853,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText12.Text) Then
                         Me.left12 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText12.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 36
                     End If
@@ -1872,7 +1873,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText13.Text) Then
                         Me.left13 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText13.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 40
                     End If
@@ -1892,7 +1893,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText14.Text) Then
                         Me.left14 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText14.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 40
                     End If
@@ -1912,7 +1913,7 @@ Public Class CloudsGameForm
 
                     If Me.which_char = Len(CloudText15.Text) Then
                         Me.left15 = 20
-                        Me.which_char = 1
+                        Me.which_char = 0
                         Me.CloudText15.Text = ""
                         Me.LblScore.Text = Val(Me.LblScore.Text) + 50
                         ' round_premit 0 holds back the clouds 9 to 15 reload until cloud 1 next

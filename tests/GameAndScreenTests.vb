@@ -49,6 +49,14 @@ Public Class GameAndScreenTests
                 Assert.Equal("10", game.LblScore.Text)
                 Assert.Equal("", game.CloudText1.Text)
 
+                ' The selection passes to the next cloud, whose word is matched from its first letter.
+                game.Timer1.Interval = 10
+                Assert.True(WaitFor(Function() Not game.CloudText1.Visible AndAlso game.CloudText2.Visible))
+                Dim nextWord As String = game.CloudText2.Text
+                Type(nextWord.Substring(1))
+                Assert.Equal("10", game.LblScore.Text)
+                Type(nextWord)
+                Assert.Equal("25", game.LblScore.Text)
             End Sub)
     End Sub
 
