@@ -261,10 +261,12 @@ Partial Public Class BasicRowForm
 
     Private Sub ExtensionRowForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         PlaceTheFormInCenter(MainMDIForm, Me)
-        Timer1.Enabled = True 'Let the timer begin the countdown
-        ' Activated fires every time the form regains focus. StartTime is taken again each time,
-        ' so the shown elapsed time restarts from zero on each return.
-        StartTime = Now 'to record the time when the lesson began
+        ' Activated fires every time the form regains focus. StartTime is taken only when the
+        ' timer first starts, so the shown elapsed time keeps running across returns.
+        If Not Timer1.Enabled Then
+            Timer1.Enabled = True 'Let the timer begin the countdown
+            StartTime = Now 'to record the time when the lesson began
+        End If
     End Sub
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
