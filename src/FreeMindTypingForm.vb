@@ -97,13 +97,18 @@ Public Class FreeMindTypingForm
             Try
                 Me.RTBoxExerciseType.SelStart = 0
                 Me.RTBoxExerciseType.SelLength = Len(Me.RTBoxExerciseType.Text)
-                Me.RTBoxExerciseType.SaveFile(openfile)
+                If openfile.ToLower.EndsWith(".txt") Then
+                    Me.RTBoxExerciseType.SaveFile(openfile, RichTextLib.LoadSaveConstants.rtfText)
+                Else
+                    Me.RTBoxExerciseType.SaveFile(openfile)
+                End If
                 ' Puts the caret at the end so typing resumes after the existing text.
                 Me.RTBoxExerciseType.SelStart = Len(Me.RTBoxExerciseType.Text)
                 Me.RTBoxExerciseType.Focus()
             Catch ex As Exception
                 ' Clearing the name after a failed save makes the next Save open the dialog again.
                 openfile = ""
+                MessageBox.Show(ex.Message)
                 Me.RTBoxExerciseType.SelStart = Len(Me.RTBoxExerciseType.Text)
                 Me.RTBoxExerciseType.Focus()
             End Try
@@ -116,14 +121,19 @@ Public Class FreeMindTypingForm
         Try
             Me.SaveFileDialog1.DefaultExt = "doc"
             Me.SaveFileDialog1.Filter = "Word Document *.Doc|*.doc|Rich Text Format *.Rtf|*.rtf|Text Only *.Txt|*.TXT"
-            Me.SaveFileDialog1.ShowDialog()
-            Me.RTBoxExerciseType.SaveFile(Me.SaveFileDialog1.FileName)
+            If Me.SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+            If Me.SaveFileDialog1.FileName.ToLower.EndsWith(".txt") Then
+                Me.RTBoxExerciseType.SaveFile(Me.SaveFileDialog1.FileName, RichTextLib.LoadSaveConstants.rtfText)
+            Else
+                Me.RTBoxExerciseType.SaveFile(Me.SaveFileDialog1.FileName)
+            End If
             openfile = Me.SaveFileDialog1.FileName
             Me.RTBoxExerciseType.SelStart = Len(Me.RTBoxExerciseType.Text)
             Me.RTBoxExerciseType.Focus()
         Catch ex As Exception
-            ' Any failure, including a cancelled dialog, leaves no remembered file name.
+            ' Any failure leaves no remembered file name.
             openfile = ""
+            MessageBox.Show(ex.Message)
             Me.RTBoxExerciseType.SelStart = Len(Me.RTBoxExerciseType.Text)
             Me.RTBoxExerciseType.Focus()
         End Try

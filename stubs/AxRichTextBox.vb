@@ -1,6 +1,6 @@
 ' Stand-in for AxRichTextLib, the interop wrapper of the VB6 RichTextBox ActiveX control, which
 ' needs COM and can't be hosted here. It is a System.Windows.Forms.RichTextBox with the members the
-' program calls, in the control's own names and types.
+' program calls, in the control's own names and types, and RichTextLib's LoadSaveConstants.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -107,9 +107,9 @@ Namespace AxRichTextLib
             [Select](SelectionStart, position - SelectionStart)
         End Sub
 
-        ''' <summary>Writes Rich Text whatever the file name ends in, as the control did.</summary>
-        Public Shadows Sub SaveFile(ByVal path As String)
-            MyBase.SaveFile(path, RichTextBoxStreamType.RichText)
+        ''' <summary>Writes Rich Text, or plain text with rtfText, whatever the file name ends in.</summary>
+        Public Shadows Sub SaveFile(ByVal path As String, Optional ByVal flags As RichTextLib.LoadSaveConstants = RichTextLib.LoadSaveConstants.rtfRTF)
+            MyBase.SaveFile(path, If(flags = RichTextLib.LoadSaveConstants.rtfText, RichTextBoxStreamType.PlainText, RichTextBoxStreamType.RichText))
         End Sub
 
         Private Function ChangesProtectedText(ByVal deleteBefore As Boolean, ByVal deleteAfter As Boolean) As Boolean
@@ -164,5 +164,15 @@ Namespace AxRichTextLib
         End Sub
 
     End Class
+
+End Namespace
+
+Namespace RichTextLib
+
+    ''' <summary>The file kinds that the control's SaveFile writes.</summary>
+    Public Enum LoadSaveConstants
+        rtfRTF = 0
+        rtfText = 1
+    End Enum
 
 End Namespace

@@ -84,9 +84,18 @@ Public Class DrillTests
             End Sub)
     End Sub
 
+    ''' <summary>Clicks Save As on the free typing screen and answers its dialog with path, or cancels it.</summary>
+    Private Shared Sub SaveAs(ByVal free As FreeMindTypingForm, ByVal path As String)
+        Answering(Sub() free.BtnSaveAs.PerformClick(),
+                  Sub(dialog)
+                      If path IsNot Nothing Then dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = path
+                      dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = If(path Is Nothing, "Cancel", "Save")).PerformClick()
+                  End Sub)
+    End Sub
+
     <Fact>
     Public Sub FreeTypingSavesTheTextThroughSaveAs()
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".rtf")
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Try
             Run(Sub()
                     OpenLesson(1)
@@ -94,20 +103,23 @@ Public Class DrillTests
                     Dim free = Forms.FreeMindTypingForm
                     WaitForTheClock()
                     Type("hello typed world")
-                    Answering(Sub() free.BtnSaveAs.PerformClick(),
-                              Sub(dialog)
-                                  dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = path
-                                  dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-                              End Sub)
+                    SaveAs(free, path & ".rtf")
+                    SaveAs(free, path & ".txt")
+                    Assert.Equal("hello typed world", File.ReadAllText(path & ".txt"))
+                    ' A cancelled dialog writes nothing, not even to the last file.
+                    File.Delete(path & ".txt")
+                    SaveAs(free, Nothing)
+                    Assert.False(File.Exists(path & ".txt"))
                     free.BtnNext.PerformClick()
                     Assert.Equal("3 wpm", GrossSpeed)
                     Assert.Equal("100 %", Accuracy)
                 End Sub)
-            Dim saved As String = File.ReadAllText(path)
+            Dim saved As String = File.ReadAllText(path & ".rtf")
             Assert.StartsWith("{\rtf", saved)
             Assert.Contains("hello typed world", saved)
         Finally
-            File.Delete(path)
+            File.Delete(path & ".rtf")
+            File.Delete(path & ".txt")
         End Try
     End Sub
 
