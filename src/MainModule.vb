@@ -35,7 +35,7 @@ Module MainModule
         Dim Finish As Long
 
         If SpanText = "" Then
-            Span = ""
+            Span = 0
             Exit Function
         Else
             If Splitter = "" Then
