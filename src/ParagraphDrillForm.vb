@@ -286,10 +286,12 @@ Public Class ParagraphDrillForm
 
     Private Sub ParagraphDrillForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         PlaceTheFormInCenter(MainMDIForm, Me)
-        ' StartTime is set on every activation, so the clock restarts from zero whenever the form
-        ' becomes active again, not only when it is first shown.
-        Timer1.Enabled = True
-        StartTime = Now()
+        ' StartTime is set only when the timer first starts, so the clock keeps running whenever
+        ' the form becomes active again.
+        If Not Timer1.Enabled Then
+            Timer1.Enabled = True
+            StartTime = Now()
+        End If
     End Sub
 
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnClose.Click
