@@ -64,7 +64,7 @@ Partial Public Class TempExtensionRowForm
         Btn8.BackgroundImage = ImageCollectionForm1.Btn8.BackgroundImage
         Btn9.BackgroundImage = ImageCollectionForm1.Btn9.BackgroundImage
         BtnMinus.BackgroundImage = ImageCollectionForm1.BtnMinus.BackgroundImage
-        BtnMinus.BackgroundImage = ImageCollectionForm1.BtnMinus.BackgroundImage
+        BtnPlus.BackgroundImage = ImageCollectionForm1.BtnPlus.BackgroundImage
         BtnPipe.BackgroundImage = ImageCollectionForm1.BtnPipe.BackgroundImage
         BtnBS.BackgroundImage = ImageCollectionForm1.BtnBS.BackgroundImage
         BtnQuot.BackgroundImage = ImageCollectionForm1.BtnQuot.BackgroundImage
@@ -156,8 +156,10 @@ Partial Public Class TempExtensionRowForm
                 ' textlen 5, and Right(..., 4) leaves "g dl".
                 RTBoxExerciseText.Text = Microsoft.VisualBasic.Right(RTBoxExerciseText.Text, textlen - 1)
                 ' Once the last character is gone the text is empty, and Asc of an empty string
-                ' raises an ArgumentException.
-                Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
+                ' raises an ArgumentException, so no key is highlighted then.
+                If RTBoxExerciseText.Text <> "" Then
+                    Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
+                End If
             Else
                 Check_End()
                 ' The order matters: reset all keys, then highlight the expected key, then mark
@@ -183,12 +185,15 @@ Handles BtnA.KeyPress, BtnB.KeyPress, BtnC.KeyPress, BtnD.KeyPress, BtnE.KeyPres
         BtnLeftAlt.KeyPress, BtnRightAlt.KeyPress, BtnLeftWindow.KeyPress, BtnRightWindow.KeyPress, BtnCaps.KeyPress, BtnEnter.KeyPress
         Check_End()
         textlen = Len(RTBoxExerciseText.Text)
+        If textlen = 0 Then Exit Sub
 
         ' A correct key removes the matched character and moves the highlight to the next one. A
         ' wrong key leaves the text unchanged, so the same character stays expected.
         If (Asc(e.KeyChar) = Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1))) Then
             RTBoxExerciseText.Text = Microsoft.VisualBasic.Right(RTBoxExerciseText.Text, textlen - 1)
-            Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
+            If RTBoxExerciseText.Text <> "" Then
+                Blue_Key(Asc(Microsoft.VisualBasic.Left(RTBoxExerciseText.Text, 1)))
+            End If
         Else
             Check_End()
             ClearKey()
