@@ -179,10 +179,10 @@ Public Class TempParagraphDrillForm2
                 ' credit.
                 If yourword = RTBoxExerciseText.SelectedText Then
                     rightword = rightword + 1
-                    ' On KeyUp the space has already been typed, so the end of the typed text lies
-                    ' just past that space. This becomes the start of the next typed word, as long
-                    ' as typing happens at the end of the box.
-                    SelectionStart2 = Len(RTBoxExerciseType.Text)
+                    ' On KeyUp the space has already been typed, so the position just past that
+                    ' space becomes the start of the next typed word, as long as typing happens
+                    ' at the end of the box.
+                    SelectionStart2 = SelectionStart2 + Len(yourword) + 1
                     RTBoxExerciseType.SelectionStart = SelectionStart2
                     ' The word just checked ends exactly at the end of the paragraph, so it was
                     ' the last word. The drill finishes whether it was typed right or wrong.
@@ -194,7 +194,7 @@ Public Class TempParagraphDrillForm2
                     ' segment that was compared.
                     RTBoxExerciseType.SelectionLength = Len(yourword)
                     RTBoxExerciseType.SelectionColor = Color.Red
-                    SelectionStart2 = Len(RTBoxExerciseType.Text)
+                    SelectionStart2 = SelectionStart2 + Len(yourword) + 1
                     RTBoxExerciseType.SelectionStart = SelectionStart2
                     ' Same end-of-paragraph test as the matching branch, so a wrong last word also
                     ' finishes the drill.
