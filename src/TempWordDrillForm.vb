@@ -100,6 +100,7 @@ Public Class TempWordDrillForm
         End If
 
         If exityes = 1 Then
+            exityes = 0
             MsgBox("Exercise Completed!!!")
         End If
     End Sub
