@@ -221,13 +221,15 @@ Public Class TextDrillForm
     End Sub
 
     ''' <summary>
-    ''' Activated fires whenever the form becomes active again. Each time it does, the elapsed time
-    ''' is measured afresh from here.
+    ''' Activated fires whenever the form becomes active again. The elapsed time is measured from
+    ''' the first activation, when the timer starts.
     ''' </summary>
     Private Sub WordDrillForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         PlaceTheFormInCenter(MainMDIForm, Me)
-        Timer1.Enabled = True
-        StartTime = Now
+        If Not Timer1.Enabled Then
+            Timer1.Enabled = True
+            StartTime = Now
+        End If
     End Sub
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
