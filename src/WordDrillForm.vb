@@ -184,6 +184,7 @@ Public Class WordDrillForm
                 ' deleted. Such edits would shift the offsets that SelectionStart2 depends on.
                 RTBoxExerciseType.SelProtected = True
                 RTBoxExerciseType.SelStart = Len(RTBoxExerciseType.Text)
+                RTBoxExerciseType.SelColor = RGB(79, 166, 0)
                 yourword = ""
                 ' Words are taken to be split by exactly one space. A second space in a row would
                 ' be read as an empty word.
@@ -280,10 +281,12 @@ Public Class WordDrillForm
 
     Private Sub WordDrillForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         PlaceTheFormInCenter(MainMDIForm, Me)
-        Timer1.Enabled = True
-        ' The clock counts from the most recent activation of this form, not from when the form
-        ' was loaded.
-        StartTime = Now
+        ' The clock counts from the first activation of this form, when the timer starts, not
+        ' from when the form was loaded.
+        If Not Timer1.Enabled Then
+            Timer1.Enabled = True
+            StartTime = Now
+        End If
     End Sub
 
 

@@ -37,11 +37,12 @@ Public Class DrillTests
                 OpenLesson(1)
                 Forms.MenuForm.MenuButton4.PerformClick()
                 Dim drill = Forms.WordDrillForm
-                Type("as xy ")
+                Type("as xy as ")
                 Assert.Equal(Color.Red.ToArgb(), ColorAt(drill.RTBoxExerciseType, 3))
                 Assert.NotEqual(Color.Red.ToArgb(), ColorAt(drill.RTBoxExerciseType, 0))
+                Assert.NotEqual(Color.Red.ToArgb(), ColorAt(drill.RTBoxExerciseType, 6))
                 Assert.Equal(Color.FromArgb(200, 200, 200).ToArgb(), ColorAt(drill.RTBoxExerciseText, 3))
-                Assert.Equal(Color.Blue.ToArgb(), ColorAt(drill.RTBoxExerciseText, 6))
+                Assert.Equal(Color.Blue.ToArgb(), ColorAt(drill.RTBoxExerciseText, 9))
             End Sub)
     End Sub
 
