@@ -289,14 +289,16 @@ Partial Public Class ExtensionRowForm
 
     ''' <summary>
     ''' Activated fires each time the form regains focus in the MDI parent, not just once.
-    ''' Everything here repeats on each return.
+    ''' Everything here but the start of the clock repeats on each return.
     ''' </summary>
     Private Sub ExtensionRowForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         PlaceTheFormInCenter(MainMDIForm, Me)
-        Timer1.Enabled = True
-        ' The start time resets on every activation, so timing counts from the most recent time
-        ' the form was focused.
-        StartTime = Now()
+        ' The start time is taken only when the timer first starts, so timing keeps running across
+        ' returns to the form.
+        If Not Timer1.Enabled Then
+            Timer1.Enabled = True
+            StartTime = Now()
+        End If
         ' Puts focus back on the off-screen button so typed keys reach BtnTemp_KeyPress again.
         BtnTemp.Focus()
     End Sub

@@ -142,10 +142,12 @@ Public Class FreeMindTypingForm
     Dim CurrentTime As Date
     Private Sub FreeMindTypingForm_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         MainModule.PlaceTheFormInCenter(MainMDIForm, Me)
-        Me.Timer1.Enabled = True
-        ' The clock restarts from zero on every activation, so elapsed time counts from the last
-        ' time the form was activated.
-        StartTime = Now
+        ' The clock starts with the timer on the first activation and keeps running across
+        ' later ones.
+        If Not Me.Timer1.Enabled Then
+            Me.Timer1.Enabled = True
+            StartTime = Now
+        End If
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
