@@ -264,6 +264,7 @@ Public Class ParagraphDrillForm
                 RTBoxExerciseType.SelProtected = True
 
                 RTBoxExerciseType.SelStart = Len(RTBoxExerciseType.Text)
+                RTBoxExerciseType.SelColor = RGB(79, 166, 0)
                 yourword = ""
                 ' This moves past the judged word and its single following space. After the last
                 ' word it passes the end, so neither this block nor the highlight below runs

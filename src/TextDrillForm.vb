@@ -118,6 +118,7 @@ Public Class TextDrillForm
                 RTBoxExerciseType.SelLength = Len(RTBoxExerciseType.Text)
                 RTBoxExerciseType.SelProtected = True
                 RTBoxExerciseType.SelStart = Len(RTBoxExerciseType.Text)
+                RTBoxExerciseType.SelColor = RGB(79, 166, 0)
                 yourword = ""
                 ' Now highlight Next
                 SelectionStart1 = SelectionEnd1 + 1

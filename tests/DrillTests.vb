@@ -59,10 +59,12 @@ Public Class DrillTests
                 WaitForTheClock()
                 Assert.StartsWith("auld eddie fulfills", drill.RTBoxExerciseText.Text)
 
-                Type("auld eddie xx ")
+                Type("auld xx fulfills ")
                 ' Judged words are protected: Backspace takes only the space typed after them.
                 Type(ChrW(8) & ChrW(8))
-                Assert.Equal("auld eddie xx", drill.RTBoxExerciseType.Text)
+                Assert.Equal("auld xx fulfills", drill.RTBoxExerciseType.Text)
+                Assert.Equal(Color.Red.ToArgb(), ColorAt(drill.RTBoxExerciseType, 5))
+                Assert.NotEqual(Color.Red.ToArgb(), ColorAt(drill.RTBoxExerciseType, 8))
 
                 drill.BtnNext.PerformClick()
                 Assert.Equal("3 wpm", GrossSpeed)
