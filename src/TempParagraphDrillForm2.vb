@@ -227,9 +227,9 @@ Public Class TempParagraphDrillForm2
             End If
         End If
 
-        ' exityes is only reset in Load. Once it is set, every later key release in the typing box
-        ' shows the message again, not only Space.
+        ' exityes is reset before the message, so it shows once.
         If exityes = 1 Then
+            exityes = 0
             MsgBox("Exercise Completed!!!")
         End If
 
