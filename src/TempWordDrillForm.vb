@@ -49,8 +49,8 @@ Public Class TempWordDrillForm
                 If yourword = RTBoxExerciseText.SelectedText Then
                     rightword = rightword + 1
 
-                    ' The next typed word is read from just after the space that was just entered.
-                    SelectionStart2 = Len(RTBoxExerciseType.Text)
+                    ' The next typed word is read from just after the space that ended this word.
+                    SelectionStart2 = SelectionStart2 + Len(yourword) + 1
                     RTBoxExerciseType.SelectionStart = SelectionStart2
                     ' Reaching the exercise's last character marks it complete, whether or not
                     ' this word matched.
@@ -63,7 +63,7 @@ Public Class TempWordDrillForm
                     RTBoxExerciseType.SelectionStart = SelectionStart2
                     RTBoxExerciseType.SelectionLength = Len(yourword)
                     RTBoxExerciseType.SelectionColor = Color.Red
-                    SelectionStart2 = Len(RTBoxExerciseType.Text)
+                    SelectionStart2 = SelectionStart2 + Len(yourword) + 1
                     RTBoxExerciseType.SelectionStart = SelectionStart2
                     If SelectionEnd1 = Len(RTBoxExerciseText.Text) Then
                         exityes = 1
