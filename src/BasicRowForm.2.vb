@@ -175,7 +175,7 @@ Partial Public Class BasicRowForm
             Case 45
                 BtnMinus.BackgroundImage = ImageCollectionForm2.BtnMinusR.BackgroundImage
             Case 46
-                BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThan.BackgroundImage
+                BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThanR.BackgroundImage
             ' Slash (47) and question mark (63) share BtnQueMark.
             Case 47
                 BtnQueMark.BackgroundImage = ImageCollectionForm2.BtnQueMarkR.BackgroundImage
@@ -190,7 +190,7 @@ Partial Public Class BasicRowForm
             Case 61
                 BtnPlus.BackgroundImage = ImageCollectionForm2.BtnPlusR.BackgroundImage
             Case 62
-                BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThan.BackgroundImage
+                BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThanR.BackgroundImage
             Case 63
                 BtnQueMark.BackgroundImage = ImageCollectionForm2.BtnQueMarkR.BackgroundImage
             ' '@' (64) is Shift+2, so it lights Btn2.

@@ -180,7 +180,7 @@ Partial Public Class ExtensionRowForm
             BtnMinus.BackgroundImage = ImageCollectionForm2.BtnMinusR.BackgroundImage
         ElseIf KeyAscii = Asc(".") Then
             ' "." and ">" share BtnGreaterThan.
-            BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThan.BackgroundImage
+            BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThanR.BackgroundImage
         ElseIf KeyAscii = Asc("/") Then
             ' "/" and "?" share BtnQueMark.
             BtnQueMark.BackgroundImage = ImageCollectionForm2.BtnQueMarkR.BackgroundImage
@@ -194,7 +194,7 @@ Partial Public Class ExtensionRowForm
         ElseIf KeyAscii = Asc("=") Then
             BtnPlus.BackgroundImage = ImageCollectionForm2.BtnPlusR.BackgroundImage
         ElseIf KeyAscii = Asc(">") Then
-            BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThan.BackgroundImage
+            BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThanR.BackgroundImage
         ElseIf KeyAscii = Asc("?") Then
             BtnQueMark.BackgroundImage = ImageCollectionForm2.BtnQueMarkR.BackgroundImage
         ElseIf KeyAscii = Asc("@") Then

@@ -41,7 +41,7 @@ Partial Class ImageCollectionForm2
         Me.BtnTabR = New System.Windows.Forms.Button
         Me.BtnTiledR = New System.Windows.Forms.Button
         Me.BtnQueMarkR = New System.Windows.Forms.Button
-        Me.BtnGreaterThan = New System.Windows.Forms.Button
+        Me.BtnGreaterThanR = New System.Windows.Forms.Button
         Me.BtnLessThanR = New System.Windows.Forms.Button
         Me.BtnMR = New System.Windows.Forms.Button
         Me.BtnNR = New System.Windows.Forms.Button
@@ -324,16 +324,16 @@ Partial Class ImageCollectionForm2
         Me.BtnQueMarkR.TabIndex = 40
         Me.BtnQueMarkR.UseVisualStyleBackColor = True
         '
-        'BtnGreaterThan
+        'BtnGreaterThanR
         '
-        Me.BtnGreaterThan.BackgroundImage = My.Resources.Resources.GraterThanR
-        Me.BtnGreaterThan.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.BtnGreaterThan.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.BtnGreaterThan.Location = New System.Drawing.Point(403, 134)
-        Me.BtnGreaterThan.Name = "BtnGreaterThan"
-        Me.BtnGreaterThan.Size = New System.Drawing.Size(37, 40)
-        Me.BtnGreaterThan.TabIndex = 39
-        Me.BtnGreaterThan.UseVisualStyleBackColor = True
+        Me.BtnGreaterThanR.BackgroundImage = My.Resources.Resources.GraterThanR
+        Me.BtnGreaterThanR.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BtnGreaterThanR.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnGreaterThanR.Location = New System.Drawing.Point(403, 134)
+        Me.BtnGreaterThanR.Name = "BtnGreaterThanR"
+        Me.BtnGreaterThanR.Size = New System.Drawing.Size(37, 40)
+        Me.BtnGreaterThanR.TabIndex = 39
+        Me.BtnGreaterThanR.UseVisualStyleBackColor = True
         '
         'BtnLessThanR
         '
@@ -781,7 +781,7 @@ Partial Class ImageCollectionForm2
         Me.Controls.Add(Me.BtnTabR)
         Me.Controls.Add(Me.BtnTiledR)
         Me.Controls.Add(Me.BtnQueMarkR)
-        Me.Controls.Add(Me.BtnGreaterThan)
+        Me.Controls.Add(Me.BtnGreaterThanR)
         Me.Controls.Add(Me.BtnLessThanR)
         Me.Controls.Add(Me.BtnMR)
         Me.Controls.Add(Me.BtnNR)
@@ -856,7 +856,7 @@ Partial Class ImageCollectionForm2
     Friend WithEvents BtnSR As System.Windows.Forms.Button
     Friend WithEvents BtnAR As System.Windows.Forms.Button
     Friend WithEvents BtnQueMarkR As System.Windows.Forms.Button
-    Friend WithEvents BtnGreaterThan As System.Windows.Forms.Button
+    Friend WithEvents BtnGreaterThanR As System.Windows.Forms.Button
     Friend WithEvents BtnLessThanR As System.Windows.Forms.Button
     Friend WithEvents BtnMR As System.Windows.Forms.Button
     Friend WithEvents BtnNR As System.Windows.Forms.Button

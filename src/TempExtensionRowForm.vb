@@ -371,7 +371,7 @@ Partial Public Class TempExtensionRowForm
             Exit Sub
 
         ElseIf KeyAscii = Asc(".") Then
-            BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThan.BackgroundImage
+            BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThanR.BackgroundImage
             Exit Sub
 
         ElseIf KeyAscii = Asc("/") Then
@@ -395,7 +395,7 @@ Partial Public Class TempExtensionRowForm
             Exit Sub
 
         ElseIf KeyAscii = Asc(">") Then
-            BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThan.BackgroundImage
+            BtnGreaterThan.BackgroundImage = ImageCollectionForm2.BtnGreaterThanR.BackgroundImage
             Exit Sub
 
         ElseIf KeyAscii = Asc("?") Then
