@@ -73,7 +73,7 @@ Partial Public Class BasicRowForm
         BtnRightAlt.BackgroundImage = ImageCollectionForm1.BtnRightAlt.BackgroundImage
     End Sub
 
-    Private Sub ExtensionRowForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BasicRowForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Used to type the seleted text in the exercise
         RTBoxExerciseText.Font = CreateFont(AppDomain.CurrentDomain.BaseDirectory & "Fonts\times.ttf", 35, FontStyle.Regular, GraphicsUnit.Point)
         ' start = 0 keeps BtnTemp_Enter from repainting the keyboard. endnow = 0 lets key presses
@@ -259,7 +259,7 @@ Partial Public Class BasicRowForm
         End If
     End Sub
 
-    Private Sub ExtensionRowForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub BasicRowForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         PlaceTheFormInCenter(MainMDIForm, Me)
         ' Activated fires every time the form regains focus. StartTime is taken only when the
         ' timer first starts, so the shown elapsed time keeps running across returns.

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class ImageCollectionForm3
 
-    Private Sub ImageCollectionForm2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ImageCollectionForm3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 End Class

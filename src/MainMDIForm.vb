@@ -1,6 +1,6 @@
 Public Class MainMDIForm
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainMDIForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = ProductNameAndVersion
         ' Mono does not maximise a window with a fixed border, so the window covers the screen itself.
         Me.Bounds = Screen.PrimaryScreen.WorkingArea
@@ -17,7 +17,7 @@ Public Class MainMDIForm
     ''' Every child screen is recentred whenever this window changes size. A new screen needs its
     ''' own line here to stay centred.
     ''' </summary>
-    Private Sub Form2_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
+    Private Sub MainMDIForm_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         PlaceTheFormInCenter(Me, BasicRowForm)
         PlaceTheFormInCenter(Me, BubblesGameForm)
         PlaceTheFormInCenter(Me, BubblesGameInstructionsForm)

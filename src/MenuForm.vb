@@ -128,7 +128,7 @@ Public Class MenuForm
         MenuButton5.BackgroundImage = Nothing
     End Sub
 
-    Private Sub Button6_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton6.Leave
+    Private Sub MenuButton6_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton6.Leave
         MenuButton6.BackgroundImage = Nothing
     End Sub
 

@@ -97,7 +97,7 @@ Public Class ParagraphDrillForm
         BtnRightAlt.BackgroundImage = ImageCollectionForm1.BtnRightAlt.BackgroundImage
     End Sub
 
-    Private Sub ParagraphForm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ParagraphDrillForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RTBoxExerciseText.Font = CreateFont(AppDomain.CurrentDomain.BaseDirectory & "Fonts\times.ttf", 20, FontStyle.Regular, GraphicsUnit.Point)
         RTBoxExerciseType.Font = CreateFont(AppDomain.CurrentDomain.BaseDirectory & "Fonts\times.ttf", 20, FontStyle.Regular, GraphicsUnit.Point)
 

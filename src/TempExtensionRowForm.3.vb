@@ -92,7 +92,7 @@ Partial Public Class TempExtensionRowForm
 
     End Sub
 
-    Private Sub MenuForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TempExtensionRowForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The font file is found through the application's base directory, so the Fonts folder has
         ' to sit beside the executable whatever the working directory is.
         RTBoxExerciseText.Font = CreateFont(System.AppDomain.CurrentDomain.BaseDirectory + "Fonts\MFDEV010.TTF", 22, FontStyle.Bold, GraphicsUnit.Point)

@@ -58,7 +58,7 @@ Public Class TempParagraphDrillForm2
     ''' Sets up fonts and colors, loads the paragraph chosen by Which_Para, counts its words, resets
     ''' the cursors and highlights the first word.
     ''' </summary>
-    Private Sub ParagraphForm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TempParagraphDrillForm2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         RTBoxExerciseText.Font = FontsModule.CreateFont(AppDomain.CurrentDomain.BaseDirectory & "Fonts\times.ttf", 20, FontStyle.Regular, GraphicsUnit.Point)
         RTBoxExerciseType.Font = FontsModule.CreateFont(AppDomain.CurrentDomain.BaseDirectory & "Fonts\times.ttf", 20, FontStyle.Regular, GraphicsUnit.Point)

@@ -148,7 +148,7 @@ Public Class TextDrillForm
     ''' Loads the passage chosen by Which_Para, counts its words into TotalWords, then highlights
     ''' the first word.
     ''' </summary>
-    Private Sub WordDrillForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TextDrillForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RTBoxExerciseText.Font = CreateFont(AppDomain.CurrentDomain.BaseDirectory & "Fonts\times.ttf", 30, FontStyle.Regular, GraphicsUnit.Point)
         RTBoxExerciseType.Font = CreateFont(AppDomain.CurrentDomain.BaseDirectory & "Fonts\times.ttf", 30, FontStyle.Regular, GraphicsUnit.Point)
         RTBoxExerciseText.ForeColor = Color.Black
@@ -225,7 +225,7 @@ Public Class TextDrillForm
     ''' Activated fires whenever the form becomes active again. The elapsed time is measured from
     ''' the first activation, when the timer starts.
     ''' </summary>
-    Private Sub WordDrillForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub TextDrillForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         PlaceTheFormInCenter(MainMDIForm, Me)
         If Not Timer1.Enabled Then
             Timer1.Enabled = True

@@ -59,7 +59,7 @@ Public Class WelcomeForm
         LicenceForm.ShowDialog()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WelcomeForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MainModule.PlaceTheFormInCenter(MainMDIForm, Me)
         Dim fileName As String = Application.StartupPath + "\Users.txt"
         Try
