@@ -88,6 +88,15 @@ Public Class FreeMindTypingForm
 
     End Sub
 
+    ''' <summary>Writes the typed text to path: plain text for a .txt file, else Rich Text.</summary>
+    Private Sub SaveTypedText(ByVal path As String)
+        If path.ToLower.EndsWith(".txt") Then
+            Me.RTBoxExerciseType.SaveFile(path, RichTextLib.LoadSaveConstants.rtfText)
+        Else
+            Me.RTBoxExerciseType.SaveFile(path)
+        End If
+    End Sub
+
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
 
         ' No file has been saved yet in this session, so Save goes through Save As to get a name.
@@ -97,11 +106,7 @@ Public Class FreeMindTypingForm
             Try
                 Me.RTBoxExerciseType.SelStart = 0
                 Me.RTBoxExerciseType.SelLength = Len(Me.RTBoxExerciseType.Text)
-                If openfile.ToLower.EndsWith(".txt") Then
-                    Me.RTBoxExerciseType.SaveFile(openfile, RichTextLib.LoadSaveConstants.rtfText)
-                Else
-                    Me.RTBoxExerciseType.SaveFile(openfile)
-                End If
+                SaveTypedText(openfile)
                 ' Puts the caret at the end so typing resumes after the existing text.
                 Me.RTBoxExerciseType.SelStart = Len(Me.RTBoxExerciseType.Text)
                 Me.RTBoxExerciseType.Focus()
@@ -122,11 +127,7 @@ Public Class FreeMindTypingForm
             Me.SaveFileDialog1.DefaultExt = "doc"
             Me.SaveFileDialog1.Filter = "Word Document *.Doc|*.doc|Rich Text Format *.Rtf|*.rtf|Text Only *.Txt|*.TXT"
             If Me.SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
-            If Me.SaveFileDialog1.FileName.ToLower.EndsWith(".txt") Then
-                Me.RTBoxExerciseType.SaveFile(Me.SaveFileDialog1.FileName, RichTextLib.LoadSaveConstants.rtfText)
-            Else
-                Me.RTBoxExerciseType.SaveFile(Me.SaveFileDialog1.FileName)
-            End If
+            SaveTypedText(Me.SaveFileDialog1.FileName)
             openfile = Me.SaveFileDialog1.FileName
             Me.RTBoxExerciseType.SelStart = Len(Me.RTBoxExerciseType.Text)
             Me.RTBoxExerciseType.Focus()
