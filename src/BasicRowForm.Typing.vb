@@ -315,13 +315,12 @@ Partial Public Class BasicRowForm
         Else
             strsec = (CurrentTime.Subtract(StartTime).Seconds).ToString
         End If
-        ' The string parts are turned back into numbers for TimeUsedInMinutes, and CInt rounds to
-        ' the nearest minute with ties going to even. So 2 min 29 s gives 2, 2 min 30 s gives 2
-        ' and 3 min 30 s gives 4. Anything under 30 s gives 0, which is then raised to 1.
+        ' The string parts are turned back into numbers for TimeUsedInMinutes, in fractional
+        ' minutes. So 1 min 20 s gives 1.33. Anything under a minute is raised to 1.
         TimeUsed = strhr & ":" & strmin & ":" & strsec
         'Now, calculating TimeUsedInMinutes so as to get NetSpeed in cpm
-        TimeUsedInMinutes = CInt(CDbl(strhr) * 60 + CDbl(strmin) + _
-                                    CDbl(strsec) / 60) 'Found the accurate minutes used. It 
+        TimeUsedInMinutes = CDbl(strhr) * 60 + CDbl(strmin) + _
+                                    CDbl(strsec) / 60 'Found the accurate minutes used. It 
         'will be used while calculating NetSpeed in CPM
         If TimeUsedInMinutes < 1 Then : TimeUsedInMinutes = 1 : End If 'To avoid DevideByZeroException
         'Show the time elapsed to the user

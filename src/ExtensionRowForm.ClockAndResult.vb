@@ -34,8 +34,8 @@ Partial Public Class ExtensionRowForm
         End If
 
         TimeUsed = hr & ":" & min & ":" & sec
-        ' CInt rounds halves to even, so 2 min 30 s gives 2 minutes and 1 min 30 s also gives 2.
-        TimeUsedInMinutes = CInt(CDbl(hr) * 60 + CDbl(min) + CDbl(sec) / 60)
+        ' Fractional minutes: 1 min 30 s gives 1.5.
+        TimeUsedInMinutes = CDbl(hr) * 60 + CDbl(min) + CDbl(sec) / 60
         ' The one-minute floor keeps the speed divisions in BtnNext_Click from dividing by zero.
         If TimeUsedInMinutes < 1 Then
             TimeUsedInMinutes = 1

@@ -173,10 +173,10 @@ Public Class FreeMindTypingForm
         End If
         TimeUsed = strhours + ":" + strminutes + ":" + strseconds
         ' Option Strict is off, so the strings convert to numbers before the arithmetic. For
-        ' example, 00:02:45 gives 0*60 + 2 + 45/60 = 2.75, and CInt rounds that to 3.
-        TimeUsedInMinutes = CInt(strhours * 60 + strminutes + strseconds / 60)
+        ' example, 00:02:45 gives 0*60 + 2 + 45/60 = 2.75.
+        TimeUsedInMinutes = strhours * 60 + strminutes + strseconds / 60
         ' A floor of one minute keeps BtnNext_Click from dividing by zero when Next is pressed
-        ' within the first half minute.
+        ' within the first minute.
         If TimeUsedInMinutes < 1 Then TimeUsedInMinutes = 1
         Me.LblTimeUsed.Text = MainModule.TimeUsed
     End Sub

@@ -12,7 +12,7 @@ Module MainModule
     Public sound_status As Integer = 1
     Public IsRegisteredProduct As Boolean = False
     Public TimeUsed As String = "00:00:00"
-    Public TimeUsedInMinutes As Integer = 0
+    Public TimeUsedInMinutes As Double = 0
     Public GrossSpeed As String = "00 wpm"
     Public Accuracy As String = "00 %"
     Public NetSpeed As String = "00 wpm"

@@ -334,10 +334,8 @@ Public Class WordDrillForm
         End If
 
         TimeUsed = Hrs & ":" & Mins & ":" & Secs
-        ' CInt rounds to the nearest whole minute, with halves going to the even number. Example:
-        ' 00:02:29 is 2.48, which gives 2. 00:02:31 is 2.52, which gives 3. 00:00:30 is 0.5, which
-        ' gives 0.
-        TimeUsedInMinutes = CInt((CDbl(Hrs) * 60) + CDbl(Mins) + (CDbl(Secs) / 60))
+        ' Fractional minutes. Example: 00:02:30 gives 2.5.
+        TimeUsedInMinutes = (CDbl(Hrs) * 60) + CDbl(Mins) + (CDbl(Secs) / 60)
 
         ' The floor of 1 keeps the speed divisions in BtnNext_Click from dividing by zero during
         ' the first minute.

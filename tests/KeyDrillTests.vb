@@ -22,10 +22,14 @@ Public Class KeyDrillTests
                 Assert.Same(Forms.ImageCollectionForm2.BtnXR.BackgroundImage, drill.BtnX.BackgroundImage)
                 Assert.Same(keys.BtnSB.BackgroundImage, drill.BtnS.BackgroundImage)
 
+                ' Speeds divide by the minutes used with their fraction: 1 min 20 s is 1.33, not 1.
+                StartedSecondsAgo(drill, 80)
+                WaitForTheClock()
                 Type(drillText.Substring(1))
                 Assert.True(drill.IsDisposed)
                 Assert.True(Forms.ResultForm.Visible)
                 Assert.Equal("99 %", Accuracy)
+                Assert.Equal(Int((drillText.Length + 1) / TimeSpan.Parse(TimeUsed).TotalMinutes) & " cpm", GrossSpeed)
 
                 ' OK after exercise n (here 1.1 on button 2) focuses the menu's next exercise.
                 Forms.ResultForm.BtnOK.PerformClick()

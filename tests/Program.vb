@@ -62,6 +62,11 @@ Public Module Program
         Assert.True(WaitFor(Function() TimeUsed <> ""))
     End Sub
 
+    ''' <summary>Moves an exercise's start back, as if it had begun that many seconds ago.</summary>
+    Public Sub StartedSecondsAgo(ByVal exercise As Form, ByVal seconds As Integer)
+        exercise.GetType().GetField("StartTime", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(exercise, Now.AddSeconds(-seconds))
+    End Sub
+
     Public Sub ClickLink(ByVal link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
