@@ -1033,12 +1033,15 @@ Public Class CloudsGameForm
                 CloudText1.Text = ""
             End If
             ' If the leaving cloud held the selection, it passes to cloud 2 at that cloud's row
-            ' position: top 227, which is its picture top 235 less 8, and 18 px left of it.
+            ' position: top 227, which is its picture top 235 less 8, and 18 px left of it. As on
+            ' a selection key, the typed box is emptied and matching restarts at the first letter.
             If current1 = "yes" Then
                 shp_select.Top = 227
                 shp_select.Left = left2 - 18
                 shp_select_Left = left2 - 18
                 current2 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current1 = "no"
             cloud1 = "no"
@@ -1064,6 +1067,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left3 - 18
                 shp_select_Left = left3 - 18
                 current3 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current2 = "no"
             cloud2 = "no"
@@ -1082,6 +1087,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left4 - 18
                 shp_select_Left = left4 - 18
                 current4 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current3 = "no"
             cloud3 = "no"
@@ -1100,6 +1107,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left5 - 18
                 shp_select_Left = left5 - 18
                 current5 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current4 = "no"
             cloud4 = "no"
@@ -1119,6 +1128,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left6 - 18
                 shp_select_Left = left6 - 18
                 current6 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current5 = "no"
             cloud5 = "no"
@@ -1137,6 +1148,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left7 - 18
                 shp_select_Left = left7 - 18
                 current7 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current6 = "no"
             cloud6 = "no"
@@ -1155,6 +1168,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left8 - 18
                 shp_select_Left = left8 - 18
                 current8 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current7 = "no"
             cloud7 = "no"
@@ -1173,6 +1188,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left9 - 18
                 shp_select_Left = left9 - 18
                 current9 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current8 = "no"
             cloud8 = "no"
@@ -1195,6 +1212,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left10 - 18
                 shp_select_Left = left10 - 18
                 current10 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current9 = "no"
             cloud9 = "no"
@@ -1213,6 +1232,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left11 - 18
                 shp_select_Left = left11 - 18
                 current11 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current10 = "no"
             cloud10 = "no"
@@ -1231,6 +1252,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left12 - 18
                 shp_select_Left = left12 - 18
                 current12 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current11 = "no"
             cloud11 = "no"
@@ -1249,6 +1272,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left13 - 18
                 shp_select_Left = left13 - 18
                 current13 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current12 = "no"
             cloud12 = "no"
@@ -1267,6 +1292,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left14 - 18
                 shp_select_Left = left14 - 18
                 current14 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current13 = "no"
             cloud13 = "no"
@@ -1285,6 +1312,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left15 - 18
                 shp_select_Left = left15 - 18
                 current15 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current14 = "no"
             cloud14 = "no"
@@ -1303,6 +1332,8 @@ Public Class CloudsGameForm
                 shp_select.Left = left1 - 18
                 shp_select_Left = left1 - 18
                 current1 = "yes"
+                Me.which_char = 1
+                WriteBox1.Text = ""
             End If
             current15 = "no"
             cloud15 = "no"
@@ -1603,9 +1634,11 @@ Public Class CloudsGameForm
     ''' press the right one to go on. Only the block whose cloudN and currentN are both "yes" acts.
     ''' </summary>
     Private Sub WriteBox1_KeyPressEvent(ByVal sender As Object, ByVal e As AxRichTextLib.DRichTextEvents_KeyPressEvent) Handles WriteBox1.KeyPressEvent
-        ' Escape (27) leaves the game through the Cancel button.
+        ' Escape (27) leaves the game through the Cancel button. The form is closed then, so
+        ' nothing below may read its word boxes.
         If e.keyAscii = 27 Then
             BtnCancel.PerformClick()
+            Exit Sub
         End If
 
         If cloud1 = "yes" And current1 = "yes" Then

@@ -57,6 +57,15 @@ Public Class GameAndScreenTests
                 Assert.Equal("10", game.LblScore.Text)
                 Type(nextWord)
                 Assert.Equal("25", game.LblScore.Text)
+
+                ' So is the word after a cloud that leaves half typed.
+                Assert.True(WaitFor(Function() Not game.CloudText2.Visible AndAlso game.CloudText3.Visible))
+                Type("g")
+                Assert.True(WaitFor(Function() Not game.CloudText3.Visible AndAlso game.CloudText4.Visible))
+                Type("kj")
+                Assert.Equal("25", game.LblScore.Text)
+                Type(";kj")
+                Assert.Equal("45", game.LblScore.Text)
             End Sub)
     End Sub
 
